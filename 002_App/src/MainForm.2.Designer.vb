@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents FirstSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SecondSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FirstMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainPanel As System.Windows.Forms.Panel
+    Friend WithEvents FourthSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SecondMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThirdMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FourthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FifthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintOptionsDialog As System.Windows.Forms.PrintDialog
+    Friend WithEvents PageLayoutDialog As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents FirstToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FifthSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SixthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeventhMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SixthSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintPreviewWindow As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents EighthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NinthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents TenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EleventhMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwelfthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThirteenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeventhSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StatusText As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents FourteenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FifteenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SixteenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeventeenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DocumentBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents UpdateTimer As System.Windows.Forms.Timer
+    Friend WithEvents EighteenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NineteenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwentiethMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SecondStatusText As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TwentyFirstMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HintProvider As System.Windows.Forms.ToolTip
+    Friend WithEvents SecondToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ThirdToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EighthSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FourthToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents NinthSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TwentySecondMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TenthSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents InfoLabel2 As System.Windows.Forms.Label
+    Friend WithEvents TwentyThirdMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwentyFourthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwentyFifthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwentySixthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwentySeventhMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwentyEighthMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

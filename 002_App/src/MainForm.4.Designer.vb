@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ContextStrip01 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MenuItem01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolButton01 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MenuItem06 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshTimer2 As System.Windows.Forms.Timer
+    Friend WithEvents ToolButton02 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolButton03 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolButton04 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolButton05 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DropDownButton01 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents Separator01 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Separator02 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolButton06 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MenuItem08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Separator03 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DropDownButton02 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents StatusLabel01 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Separator04 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolButton07 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolButton08 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Separator05 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolButton09 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolButton10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Separator06 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolButton11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Separator07 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem30 As System.Windows.Forms.ToolStripMenuItem
+End Class

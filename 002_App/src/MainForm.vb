@@ -1,0 +1,416 @@
+Imports System.Drawing.Printing
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Shared, so one list serves every MainForm in the process, and it stays Nothing until some
+    ''' code creates it. A WeakReference does not keep its form alive, so any entry may point at a
+    ''' collected form and must be checked through Target before use.
+    ''' </summary>
+    Private Shared _openWindows As List(Of WeakReference)
+
+#Region " Windows Form Designer generated code "
+
+    ''' <summary>
+    ''' Every field in this region is WithEvents. A method with a Handles clause on one of them is
+    ''' attached when the field is assigned and detached when it is reassigned or set to Nothing.
+    ''' The Windows Forms timers raise Tick on the UI thread, so their handlers can touch controls
+    ''' directly.
+    ''' </summary>
+    Friend WithEvents _refreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents _editValueMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _addEditTextMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _changeColourMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _menuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents _statusToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents _lineCountLabel As System.Windows.Forms.Label
+    Friend WithEvents _fileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _newMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _openMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _fileMenuSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _saveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _saveAsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _saveSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _printMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _printPreviewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _printSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _exitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _editMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _copyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _pasteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _pasteSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _toolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _helpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _contentsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _indexMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _searchMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _helpSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _aboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _addItemsToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _toolButtonEight As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolButtonNine As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _gunSightTimer As System.Windows.Forms.Timer
+    Friend WithEvents _viewMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _legendMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _recentFile1MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _pageSetupMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _statusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents _pageSetupStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _jpgMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _bmpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _pngMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _emfMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _mainToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _newToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _openToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _saveToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _printToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _copyToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _helpToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _toolSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _toolSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _showLinePointsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _panel As System.Windows.Forms.Panel
+    Friend WithEvents _recentFilesSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _recentFile0MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _recentFile2MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _recentFile3MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _showRegionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _printDialog As System.Windows.Forms.PrintDialog
+    Friend WithEvents _pageSetupDialog As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents _printPreviewToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _printPreviewSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _graphSizeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _graphOptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _graphOptionsSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _printPreviewDialog As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents _markerMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _addMarkerMenuItem As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' This is a standalone ComboBox control, unlike _zoomComboBox and _measurementUnitsComboBox.
+    ''' Those two are ToolStripComboBox items, whose inner control is reached through their ComboBox
+    ''' property.
+    ''' </summary>
+    Friend WithEvents _graphSelector As System.Windows.Forms.ComboBox
+    Friend WithEvents _setValuesRangeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _focusGraphSelectorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _barOrSliceBorderMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _borderMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _borderSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _clipboardModeStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _extraMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _lineGraphMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _nextLineMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _richTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents _changeCheckTimer As System.Windows.Forms.Timer
+    Friend WithEvents _optionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _nextGraphMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _prevGraphMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _fileSavedStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _addEntryMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _addItemsToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents _toolButtonTwelve As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolButtonEleven As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _toolButtonThirteen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _maximiseGraphAreaMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _toolSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _buttonMessageLabel As System.Windows.Forms.Label
+    Friend WithEvents _closeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _showLegendDialogMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _moveLeftMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _moveRightMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _moveUpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _moveDownMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _moveLeftLargeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _moveRightLargeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _moveUpLargeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _moveDownLargeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _enlargeLargeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _shrinkLargeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _lassoToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _mouseUpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _lineManagerMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _lineDetailsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _showRegionsSecondMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _makerMacrosMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _lineManagerToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _deleteToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _toolSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _magnifyToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _zoomComboBox As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents _maximiseZoomToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _measurementUnitsComboBox As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents _toolLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents _saveProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents _notificationStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _trialGmeStandardMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _markerOrLabelContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _fontMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _gridLinesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _formatPainterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _textAngleMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _anchorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _labelOrMarkerSquareMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _notchMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _allMarkersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _allMarkersToolMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _allLeftMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _rightMarkersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _leftMarkersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _topMarkersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _allLabelsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _allAnchorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _allFloatMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _allMarkersAllFloatMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _allMarkersAndLabelsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _pieAllMarkersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _editDetailsContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _axisLinesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _averageLineMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _pieSizeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _barPieBorderMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _shadingMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _undoToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _extraMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _extraMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _undoTimer As System.Windows.Forms.Timer
+    Friend WithEvents _redoToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _markerMacroToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _newGraphToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _saveGraphToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _graphStyleDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents _toolSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _gridButtonSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _gridToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _gridLinesOptionMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _addMarkersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _barSliceColourShadingMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _toolSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _canvasLeftOrCentreMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _gmeStdMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _onBrickMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _currentRecordDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents _recordToolLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents _viewCurrentDataMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _barGraphMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _lineGraphAltMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _pieGraphMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _seriesBarGraphMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _stackBarGraphMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _areaGraphMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _toolSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _axisLineLocationButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _linBarPieDetailsButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _alignLabelMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _centerToMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _horizontalCentreAxisMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _horizontalCentreCanvasMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _verticalMiddleMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _verticalCentreAxisMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _verticalCentreCanvasMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _webSiteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _shadowsToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _shadowToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _extraMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _importDataToolButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _convertNegativeSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _convertNegativeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _trialGmeStdItem As System.Windows.Forms.ToolStripMenuItem
+
+    'Required by the Windows Form Designer
+    Private _components As System.ComponentModel.IContainer
+
+    Friend WithEvents _graphPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents _mainImageList As System.Windows.Forms.ImageList
+    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
+    ''' <summary>
+    ''' System.Windows.Forms.MenuItem belongs to the older MainMenu and ContextMenu family, not to
+    ''' ToolStrip. It cannot be added to _menuStrip or to either ContextMenuStrip.
+    ''' </summary>
+    Friend WithEvents _legacyMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents _saveImageDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents _colourDialog As System.Windows.Forms.ColorDialog
+    ''' <summary>
+    ''' This name is unqualified and resolves only through the Imports System.Drawing.Printing line
+    ''' at the top of the file. Removing that import breaks this declaration, while _pageSettings is
+    ''' written fully qualified and is unaffected.
+    ''' </summary>
+    Friend WithEvents _printDocument As PrintDocument
+
+#End Region
+
+#Region " Variable Declarations "
+
+    ''' <summary>
+    ''' No field in this region has an initialiser. Booleans start False, Size and Point fields
+    ''' start at (0, 0), and String and object fields start Nothing. In Visual Basic, Nothing = ""
+    ''' is True, but calling a String member such as Length on Nothing throws.
+    ''' </summary>
+    Public IsDirty As Boolean
+    Public CanvasSize As Size
+    Public FileName As String
+    Public FileTitle As String
+    Public FileExtension As String
+
+    Private _lastMousePoint As Point
+    Private _mouseDownPoint As Point
+
+    ''' <summary>
+    ''' Starts at 0 rather than a value such as -1, so nothing distinguishes "first entry active"
+    ''' from "not yet set".
+    ''' </summary>
+    Private _activeGraphIndex As Integer
+
+    ''' <summary>
+    ''' Arrays declared with empty parentheses are Nothing, not zero length, until ReDim or
+    ''' assignment. Reading Length or an element before then throws NullReferenceException, and the
+    ''' same holds for every array field below. Pen is disposable as well.
+    ''' </summary>
+    Private _seriesPens() As Pen
+    Private _graphSize As Size
+    Private _previousSize As Size
+    Private _plotBounds As Rectangle
+
+    Public DefaultCursor, LassoCursor, MoveCursor, ResizeHorizontalCursor As System.Windows.Forms.Cursor
+    Public ResizeVerticalCursor, CrosshairCursor, PanCursor, ZoomCursor, EditCursor As System.Windows.Forms.Cursor
+    Public ImageLineGraph, ImageBarGraph, ImagePieGraph, ImageAreaGraph, ImageMarker, ImageLabel, ImageAxis, ImageGrid, ImageShadow, ImageLasso As System.Drawing.Image
+    Public ImageUndo, ImageRedo, ImageOpen, ImageSave, ImagePrint, ImageCopy, ImageHelp, ImageDelete As System.Drawing.Image
+
+    Public PrintSize As Size
+    Public PlotItems() As PlotItem
+    Public HitAreas() As System.Drawing.Rectangle
+    ''' <summary>
+    ''' Region wraps a GDI+ handle and is IDisposable. When an element of these arrays or
+    ''' SelectionRegion is replaced, or an array is re-dimensioned, the old Region's handle is
+    ''' released only once that Region is disposed or finalised.
+    ''' </summary>
+    Public MarkerRegions() As System.Drawing.Region
+    Public LabelRegions() As System.Drawing.Region
+    Public BarRegions() As System.Drawing.Region
+    Public PieRegions() As System.Drawing.Region
+    Public LineRegions() As System.Drawing.Region
+    Public AxisRegions() As System.Drawing.Region
+    Public GridRegions() As System.Drawing.Region
+    Public ShadowRegions() As System.Drawing.Region
+    Public SeriesRegions() As System.Drawing.Region
+    Public SelectionRegion As System.Drawing.Region
+    Public SelectionBounds As System.Drawing.Rectangle
+    Public HandlePoints() As System.Drawing.Point
+    Public IsLassoActive As Boolean
+    Public IsZoomed As Boolean
+    Public MaxSize As Size
+    Public PreviewImage As System.Drawing.Image
+    ''' <summary>
+    ''' Both start at 0.0. Dividing a Double by either before it is set does not throw: 10 / 0.0
+    ''' gives Infinity and 0 / 0.0 gives NaN, and those values then flow silently into anything
+    ''' computed from them.
+    ''' </summary>
+    Public ScaleX, ScaleY As Double
+    ''' <summary>
+    ''' These are two separate arrays, and nothing here ties their lengths together. Code that pairs
+    ''' a path with its title by index must resize both in step.
+    ''' </summary>
+    Public RecentFiles(), RecentFileTitles() As String
+    ''' <summary>
+    ''' TextureBrush is disposable and is Nothing until assigned.
+    ''' </summary>
+    Public ShadingBrush As System.Drawing.TextureBrush
+
+    Private _pageSettings As System.Drawing.Printing.PageSettings
+    ''' <summary>
+    ''' The four margins are Short, so their range is -32768 to 32767. PageSettings.Margins holds
+    ''' Integer values, and converting one outside that range into these fields raises
+    ''' OverflowException under Visual Basic's default integer overflow checks.
+    ''' </summary>
+    Private _leftMargin As Short
+    Private _rightMargin As Short
+    Private _topMargin As Short
+    Private _bottomMargin As Short
+    ''' <summary>
+    ''' Single starts at 0, not 1, so any size multiplied by this before it is assigned becomes
+    ''' zero.
+    ''' </summary>
+    Private _zoomFactor As Single
+
+    ''' <summary>
+    ''' Rijndael is an abstract class, so this field can only hold an instance made by a factory
+    ''' such as Rijndael.Create. It is Nothing until then, and the instance it holds is disposable.
+    ''' </summary>
+    Private _encryptionAlgorithm As System.Security.Cryptography.Rijndael
+
+    Public IsEncrypted As Boolean
+    Private _highlightPen As Pen
+
+    Private _isLoading As Boolean
+    Private _isInitialised As Boolean
+    Private _isDrawingEnabled As Boolean
+    Private _isPrinting As Boolean
+    Public ShowLegend As Boolean
+    Private _isResizing As Boolean
+    Private _isDragging As Boolean
+    Private _isUndoing As Boolean
+    Private _isRedoing As Boolean
+    Private _isSelecting As Boolean
+    Private _isMarkerMode As Boolean
+    Private _isPending As Boolean
+    Public ShowGrid As Boolean
+    Private _isZooming As Boolean
+    Public ShowMarkers As Boolean
+    Private _isSnapEnabled As Boolean
+    Private _isFormatPainting As Boolean
+    Private _statusMessage As String
+    Private _isClosing As Boolean
+    Private _lastClientSize As Size
+    Private _isMaximised As Boolean
+    Private _isAutoScale As Boolean
+    Private _isShowingLines As Boolean
+    Private _isShowingRegions As Boolean
+    Private _isShowingPoints As Boolean
+    Private _isFontDialogOpen As Boolean
+    Private _lastPoint As Point
+    Private _originPoint As Point
+    Private _isRecordChanged As Boolean
+    Private _lastSavedText As String
+    Private _rotationAngle As Single
+    Private _dragState As DragState
+    Private _isBorderVisible As Boolean
+    Private _anchorPoint As Point
+    Private _selectionState As ElementKind
+    Private _zoomState As DisplayOptions2
+    Private _isMeasuring As Boolean
+    ''' <summary>
+    ''' These Short fields start at 0 and cannot hold values above 32767.
+    ''' </summary>
+    Private _lineWidth As Short
+    Private _markerSize As Short
+    Private _isCanvasCentred As Boolean
+    Private _isHelpOpen As Boolean
+    Private _labelFontSize As Short
+    Private _isPreviewing As Boolean
+    Private _isLegendVisible As Boolean
+    Private _isDataModified As Boolean
+
+#End Region
+
+
+End Class
