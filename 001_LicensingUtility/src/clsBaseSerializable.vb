@@ -42,7 +42,7 @@ Public Class clsBaseSerializable(Of T)
     End Function
 
     Public Shared Function Compress(ByVal inData As String) As String
-        Dim encoding As New System.Text.ASCIIEncoding()
+        Dim encoding As New System.Text.UTF8Encoding()
         Dim bytes() As Byte = encoding.GetBytes(inData)
         Dim inMemoryStream As System.IO.MemoryStream = New System.IO.MemoryStream(bytes)
 
@@ -58,7 +58,7 @@ Public Class clsBaseSerializable(Of T)
             outMemoryStream.Position = 0
             ReDim outBytes(CInt(outMemoryStream.Length - 1))
             outMemoryStream.Read(outBytes, 0, CInt(outMemoryStream.Length))
-            outData = encoding.GetString(outBytes, 0, outBytes.Length)
+            outData = Convert.ToBase64String(outBytes)
         Catch ex As Exception
             outData = "Error: " & ex.Message
         End Try
@@ -67,19 +67,19 @@ Public Class clsBaseSerializable(Of T)
     End Function
 
     Public Shared Function Decompress(ByVal inData As String) As String
-        Dim encoding As New System.Text.ASCIIEncoding()
-        Dim bytes() As Byte = encoding.GetBytes(inData)
-        Dim inMemoryStream As System.IO.MemoryStream = New System.IO.MemoryStream(bytes)
+        Dim encoding As New System.Text.UTF8Encoding()
+        Dim inMemoryStream As System.IO.MemoryStream
         Dim sDecompress As String
         Dim uncompressedBytes() As Byte
         sDecompress = ""
         Try
+            inMemoryStream = New System.IO.MemoryStream(Convert.FromBase64String(inData))
             ReDim uncompressedBytes(CType(inMemoryStream.Length * 5, Int32))
 
             Dim compressedzipStream As System.IO.Compression.GZipStream = New System.IO.Compression.GZipStream(inMemoryStream, System.IO.Compression.CompressionMode.Decompress, True)
             Dim totalCount As Integer = _ReadStreamToByteArray(compressedzipStream, uncompressedBytes)
             compressedzipStream.Close()
-            sDecompress = encoding.GetString(uncompressedBytes)
+            sDecompress = encoding.GetString(uncompressedBytes, 0, totalCount)
             Decompress = "Decompressed " & totalCount.ToString & " bytes"
         Catch ex As Exception
             sDecompress = "Error while decompressing data: " & ex.Message
@@ -87,10 +87,11 @@ Public Class clsBaseSerializable(Of T)
         Decompress = sDecompress
     End Function
 
-    Private Shared Function _ReadStreamToByteArray(ByVal inStream As IO.Stream, ByVal outArray() As Byte) As Integer
+    Private Shared Function _ReadStreamToByteArray(ByVal inStream As IO.Stream, ByRef outArray() As Byte) As Integer
         Dim totalCount As Integer = 0
         Dim readCounter As Integer = 0
         While True
+            If totalCount + 100 > outArray.Length Then ReDim Preserve outArray(outArray.Length * 2 + 100)
             Dim bytesRead As Integer = inStream.Read(outArray, totalCount, 100)
             If bytesRead = 0 Then
                 Exit While
@@ -103,12 +104,12 @@ Public Class clsBaseSerializable(Of T)
     End Function
 
     Public Overloads Function ToString() As String
-        Dim fi() As System.Reflection.FieldInfo = Me.GetType.GetFields
+        Dim fi() As System.Reflection.PropertyInfo = Me.GetType.GetProperties
         Dim i As Int32
         Dim sReturn As String = ""
 
         For i = 0 To fi.Length - 1
-            sReturn += ";" & fi(i).Name & "=" & fi(i).GetValue(Me)
+            sReturn += ";" & fi(i).Name & "=" & fi(i).GetValue(Me, Nothing)
 
         Next
         If sReturn <> "" Then sReturn = sReturn.Substring(1)

@@ -8,26 +8,26 @@ Partial Class MainForm
     Friend WithEvents HelpMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WindowMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OptionsMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SearchMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend SearchMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExportMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ImportMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents NewSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CloseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend CloseMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UndoMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CutMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyButton2 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents PasteSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend PasteSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PasteButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents FormatSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolsSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RefreshButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ZoomComboBox As System.Windows.Forms.ToolStripComboBox
+    Friend ZoomComboBox As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents SaveButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents FontComboBox As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents StatusLabel As System.Windows.Forms.ToolStripLabel
@@ -40,8 +40,8 @@ Partial Class MainForm
     Friend WithEvents RenameMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DuplicateMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpTopicsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CheckUpdatesMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LogMenuItem As System.Windows.Forms.ToolStripMenuItem

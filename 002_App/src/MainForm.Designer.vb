@@ -1,7 +1,7 @@
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Friend RefreshTimer As System.Windows.Forms.Timer
     Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -16,8 +16,8 @@ Partial Class MainForm
     Friend WithEvents ImportMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExportSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RecentMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PrintSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend PrintSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ZoomMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZoomInMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZoomOutMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -29,18 +29,18 @@ Partial Class MainForm
     Friend WithEvents FullScreenMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LayoutMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LayoutSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MainToolStrip As System.Windows.Forms.ToolStrip
+    Friend OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend MainToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents NewButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents OpenButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents AutoSaveTimer As System.Windows.Forms.Timer
     Friend WithEvents UndoMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CutMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CopyMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend CopyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend StatusStrip As System.Windows.Forms.StatusStrip
     Friend WithEvents StatusTextLabel As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents PasteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend PasteMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FindMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReplaceMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectAllMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -51,6 +51,6 @@ Partial Class MainForm
     Friend WithEvents PasteButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EditSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents FindButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents HelpSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend HelpSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents HelpButton As System.Windows.Forms.ToolStripButton
 End Class
