@@ -75,7 +75,7 @@ Partial Class GraphMenuForm
         Me.Label1.AccessibleName = Nothing
         Me.Label1.AutoSize = True
         Me.Label1.ForeColor = System.Drawing.Color.Blue
-        Me.Label1.Location = New System.Drawing.Point(24, 256)
+        Me.Label1.Location = New System.Drawing.Point(8, 16)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(24, 13)
         Me.Label1.TabIndex = 7
@@ -86,9 +86,9 @@ Partial Class GraphMenuForm
         '
         Me.Label3.AccessibleName = Nothing
         Me.Label3.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.Label3.Location = New System.Drawing.Point(128, 64)
+        Me.Label3.Location = New System.Drawing.Point(56, 16)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(160, 48)
+        Me.Label3.Size = New System.Drawing.Size(216, 32)
         Me.Label3.TabIndex = 11
         Me.Label3.Text = "This application easily creates excellent graphs.  Hmep"
         '
@@ -97,9 +97,9 @@ Partial Class GraphMenuForm
         Me.Lnk0.AccessibleName = Nothing
         Me.Lnk0.ForeColor = System.Drawing.Color.Blue
         Me.Lnk0.LinkArea = New System.Windows.Forms.LinkArea(0, 30)
-        Me.Lnk0.Location = New System.Drawing.Point(8, 120)
+        Me.Lnk0.Location = New System.Drawing.Point(8, 56)
         Me.Lnk0.Name = "Lnk0"
-        Me.Lnk0.Size = New System.Drawing.Size(128, 40)
+        Me.Lnk0.Size = New System.Drawing.Size(264, 32)
         Me.Lnk0.TabIndex = 12
         Me.Lnk0.TabStop = True
         Me.Lnk0.Text = "Bar Chart - The number of days the Vietnam War took"
@@ -108,9 +108,9 @@ Partial Class GraphMenuForm
         '
         Me.Label5.AccessibleName = Nothing
         Me.Label5.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.Label5.Location = New System.Drawing.Point(208, 120)
+        Me.Label5.Location = New System.Drawing.Point(8, 128)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(72, 32)
+        Me.Label5.Size = New System.Drawing.Size(264, 16)
         Me.Label5.TabIndex = 15
         Me.Label5.Text = "Compare the Websites"
         '
@@ -123,9 +123,9 @@ Partial Class GraphMenuForm
         Me.Lnk3.AccessibleName = Nothing
         Me.Lnk3.ForeColor = System.Drawing.Color.Blue
         Me.Lnk3.LinkArea = New System.Windows.Forms.LinkArea(0, 28)
-        Me.Lnk3.Location = New System.Drawing.Point(144, 416)
+        Me.Lnk3.Location = New System.Drawing.Point(8, 182)
         Me.Lnk3.Name = "Lnk3"
-        Me.Lnk3.Size = New System.Drawing.Size(112, 24)
+        Me.Lnk3.Size = New System.Drawing.Size(264, 16)
         Me.Lnk3.TabIndex = 37
         Me.Lnk3.TabStop = True
         Me.Lnk3.Text = "Traffic.xml"
@@ -135,9 +135,9 @@ Partial Class GraphMenuForm
         Me.Lnk2.AccessibleName = Nothing
         Me.Lnk2.ForeColor = System.Drawing.Color.Blue
         Me.Lnk2.LinkArea = New System.Windows.Forms.LinkArea(0, 30)
-        Me.Lnk2.Location = New System.Drawing.Point(144, 320)
+        Me.Lnk2.Location = New System.Drawing.Point(8, 146)
         Me.Lnk2.Name = "Lnk2"
-        Me.Lnk2.Size = New System.Drawing.Size(128, 40)
+        Me.Lnk2.Size = New System.Drawing.Size(264, 32)
         Me.Lnk2.TabIndex = 36
         Me.Lnk2.TabStop = True
         Me.Lnk2.Text = "Web Graph Cookbook.xml simple Line among web sites"
@@ -147,9 +147,9 @@ Partial Class GraphMenuForm
         Me.Lnk1.AccessibleName = Nothing
         Me.Lnk1.ForeColor = System.Drawing.Color.Blue
         Me.Lnk1.LinkArea = New System.Windows.Forms.LinkArea(0, 28)
-        Me.Lnk1.Location = New System.Drawing.Point(144, 224)
+        Me.Lnk1.Location = New System.Drawing.Point(8, 92)
         Me.Lnk1.Name = "Lnk1"
-        Me.Lnk1.Size = New System.Drawing.Size(136, 40)
+        Me.Lnk1.Size = New System.Drawing.Size(264, 32)
         Me.Lnk1.TabIndex = 35
         Me.Lnk1.TabStop = True
         Me.Lnk1.Text = "Demo - Reads Sales Figures, compares them and Mana" + _
@@ -159,9 +159,9 @@ Partial Class GraphMenuForm
         '
         Me.LblRecentFiles.AccessibleName = Nothing
         Me.LblRecentFiles.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.LblRecentFiles.Location = New System.Drawing.Point(152, 160)
+        Me.LblRecentFiles.Location = New System.Drawing.Point(8, 240)
         Me.LblRecentFiles.Name = "LblRecentFiles"
-        Me.LblRecentFiles.Size = New System.Drawing.Size(96, 32)
+        Me.LblRecentFiles.Size = New System.Drawing.Size(264, 16)
         Me.LblRecentFiles.TabIndex = 34
         Me.LblRecentFiles.Text = "Recently used Files"
         '
@@ -170,7 +170,7 @@ Partial Class GraphMenuForm
         Me.Label2.AccessibleName = Nothing
         Me.Label2.AutoSize = True
         Me.Label2.ForeColor = System.Drawing.Color.Blue
-        Me.Label2.Location = New System.Drawing.Point(48, 320)
+        Me.Label2.Location = New System.Drawing.Point(8, 210)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(61, 13)
         Me.Label2.TabIndex = 38
@@ -186,7 +186,7 @@ Partial Class GraphMenuForm
         Me.GroupBox2.Controls.Add(Me.GroupBox4)
         Me.GroupBox2.Location = New System.Drawing.Point(16, 8)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(272, 128)
+        Me.GroupBox2.Size = New System.Drawing.Size(272, 168)
         Me.GroupBox2.TabIndex = 40
         Me.GroupBox2.TabStop = False
         '
@@ -197,7 +197,7 @@ Partial Class GraphMenuForm
         Me.GroupBox3.Controls.Add(Me.RdoBarGraph)
         Me.GroupBox3.Controls.Add(Me.RdoPieGraph)
         Me.GroupBox3.Controls.Add(Me.Label4)
-        Me.GroupBox3.Location = New System.Drawing.Point(8, 40)
+        Me.GroupBox3.Location = New System.Drawing.Point(8, 16)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(72, 88)
         Me.GroupBox3.TabIndex = 2
@@ -226,9 +226,9 @@ Partial Class GraphMenuForm
         'RdoPieGraph
         '
         Me.RdoPieGraph.AccessibleName = Nothing
-        Me.RdoPieGraph.Location = New System.Drawing.Point(14, 50)
+        Me.RdoPieGraph.Location = New System.Drawing.Point(14, 48)
         Me.RdoPieGraph.Name = "RdoPieGraph"
-        Me.RdoPieGraph.Size = New System.Drawing.Size(48, 13)
+        Me.RdoPieGraph.Size = New System.Drawing.Size(48, 16)
         Me.RdoPieGraph.TabIndex = 2
         Me.RdoPieGraph.Text = "Pie"
         '
@@ -247,9 +247,9 @@ Partial Class GraphMenuForm
         Me.GrpBoxLineBarOrPie.AccessibleName = Nothing
         Me.GrpBoxLineBarOrPie.Controls.Add(Me.RdoCalender)
         Me.GrpBoxLineBarOrPie.Enabled = False
-        Me.GrpBoxLineBarOrPie.Location = New System.Drawing.Point(88, 48)
+        Me.GrpBoxLineBarOrPie.Location = New System.Drawing.Point(88, 16)
         Me.GrpBoxLineBarOrPie.Name = "GrpBoxLineBarOrPie"
-        Me.GrpBoxLineBarOrPie.Size = New System.Drawing.Size(72, 72)
+        Me.GrpBoxLineBarOrPie.Size = New System.Drawing.Size(176, 64)
         Me.GrpBoxLineBarOrPie.TabIndex = 10
         Me.GrpBoxLineBarOrPie.TabStop = False
         '
@@ -267,20 +267,20 @@ Partial Class GraphMenuForm
         'GrpBoxDatesOrNums
         '
         Me.GrpBoxDatesOrNums.AccessibleName = Nothing
-        Me.GrpBoxDatesOrNums.Controls.Add(Me.RdoNumsGraph)
+        Me.GrpBoxLineBarOrPie.Controls.Add(Me.RdoNumsGraph)
         Me.GrpBoxDatesOrNums.Enabled = False
-        Me.GrpBoxDatesOrNums.Location = New System.Drawing.Point(88, 40)
+        Me.GrpBoxDatesOrNums.Location = New System.Drawing.Point(88, 16)
         Me.GrpBoxDatesOrNums.Name = "GrpBoxDatesOrNums"
-        Me.GrpBoxDatesOrNums.Size = New System.Drawing.Size(64, 80)
+        Me.GrpBoxDatesOrNums.Size = New System.Drawing.Size(176, 64)
         Me.GrpBoxDatesOrNums.TabIndex = 9
         Me.GrpBoxDatesOrNums.TabStop = False
         '
         'RdoNumsGraph
         '
         Me.RdoNumsGraph.AccessibleName = Nothing
-        Me.RdoNumsGraph.Location = New System.Drawing.Point(8, 16)
+        Me.RdoNumsGraph.Location = New System.Drawing.Point(88, 16)
         Me.RdoNumsGraph.Name = "RdoNumsGraph"
-        Me.RdoNumsGraph.Size = New System.Drawing.Size(56, 64)
+        Me.RdoNumsGraph.Size = New System.Drawing.Size(72, 40)
         Me.RdoNumsGraph.TabIndex = 0
         Me.RdoNumsGraph.Text = "Numerical "
         '
@@ -291,18 +291,18 @@ Partial Class GraphMenuForm
         Me.GroupBox4.Controls.Add(Me.RdoStackGraph)
         Me.GroupBox4.Controls.Add(Me.RdoSeriesGraph)
         Me.GroupBox4.Controls.Add(Me.RdoAreaGraph)
-        Me.GroupBox4.Location = New System.Drawing.Point(8, 16)
+        Me.GroupBox4.Location = New System.Drawing.Point(88, 80)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(256, 16)
+        Me.GroupBox4.Size = New System.Drawing.Size(176, 80)
         Me.GroupBox4.TabIndex = 5
         Me.GroupBox4.TabStop = False
         '
         'BtnCreateNewGraph
         '
         Me.BtnCreateNewGraph.AccessibleName = Nothing
-        Me.BtnCreateNewGraph.Location = New System.Drawing.Point(112, 104)
+        Me.BtnCreateNewGraph.Location = New System.Drawing.Point(72, 32)
         Me.BtnCreateNewGraph.Name = "BtnCreateNewGraph"
-        Me.BtnCreateNewGraph.Size = New System.Drawing.Size(144, 24)
+        Me.BtnCreateNewGraph.Size = New System.Drawing.Size(96, 24)
         Me.BtnCreateNewGraph.TabIndex = 1
         Me.BtnCreateNewGraph.Text = "New Graph"
         '
@@ -310,7 +310,7 @@ Partial Class GraphMenuForm
         '
         Me.RdoStackGraph.AccessibleName = Nothing
         Me.RdoStackGraph.Enabled = False
-        Me.RdoStackGraph.Location = New System.Drawing.Point(1, 39)
+        Me.RdoStackGraph.Location = New System.Drawing.Point(8, 56)
         Me.RdoStackGraph.Name = "RdoStackGraph"
         Me.RdoStackGraph.Size = New System.Drawing.Size(56, 16)
         Me.RdoStackGraph.TabIndex = 3
@@ -328,9 +328,9 @@ Partial Class GraphMenuForm
         'RdoAreaGraph
         '
         Me.RdoAreaGraph.AccessibleName = Nothing
-        Me.RdoAreaGraph.Location = New System.Drawing.Point(0, 24)
+        Me.RdoAreaGraph.Location = New System.Drawing.Point(8, 36)
         Me.RdoAreaGraph.Name = "RdoAreaGraph"
-        Me.RdoAreaGraph.Size = New System.Drawing.Size(56, 24)
+        Me.RdoAreaGraph.Size = New System.Drawing.Size(56, 16)
         Me.RdoAreaGraph.TabIndex = 2
         Me.RdoAreaGraph.Text = "Area"
         '
@@ -348,7 +348,7 @@ Partial Class GraphMenuForm
         '
         Me.BtnImport.AccessibleRole = System.Windows.Forms.AccessibleRole.None
         Me.BtnImport.AccessibleName = Nothing
-        Me.BtnImport.Location = New System.Drawing.Point(40, 286)
+        Me.BtnImport.Location = New System.Drawing.Point(72, 212)
         Me.BtnImport.Name = "BtnImport"
         Me.BtnImport.Size = New System.Drawing.Size(96, 23)
         Me.BtnImport.TabIndex = 45
@@ -367,9 +367,9 @@ Partial Class GraphMenuForm
         Me.GroupBox1.Controls.Add(Me.Label5)
         Me.GroupBox1.Controls.Add(Me.Label1)
         Me.GroupBox1.Controls.Add(Me.Label3)
-        Me.GroupBox1.Location = New System.Drawing.Point(8, 152)
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 184)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(280, 296)
+        Me.GroupBox1.Size = New System.Drawing.Size(280, 264)
         Me.GroupBox1.TabIndex = 46
         Me.GroupBox1.TabStop = False
         '

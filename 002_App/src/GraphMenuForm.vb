@@ -105,8 +105,7 @@ Public Class GraphMenuForm
 
         If RdoLineGraph.Checked = True Then
             If RdoSeriesGraph.Checked = True Then
-                ' RdoCalender and RdoNumsGraph sit in different group boxes, so they do not
-                ' uncheck each other; only RdoCalender decides Times, and anything else gives
+                ' RdoCalender decides Times; RdoNumsGraph, beside it in the same group box, gives
                 ' Numerals.
                 If RdoCalender.Checked = True Then
                     mnuName = "mnuFileLineSeriesTimes"
@@ -181,6 +180,16 @@ Public Class GraphMenuForm
         If Me.AutoCreateGraph = True Then
             PopulateRecentFilesList()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Lists under the label the files the main window opened in this run.
+    ''' </summary>
+    Private Sub PopulateRecentFilesList()
+        Dim recentFiles() As String = grapherui.AllWindows(0).RecentFiles
+        If recentFiles Is Nothing Then Exit Sub
+        LblRecentFiles.AutoSize = True
+        LblRecentFiles.Text = "Recently used Files" & vbCrLf & String.Join(vbCrLf, recentFiles)
     End Sub
 
 End Class

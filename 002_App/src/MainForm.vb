@@ -8,7 +8,7 @@ Partial Public Class MainForm
     ''' code creates it. A WeakReference does not keep its form alive, so any entry may point at a
     ''' collected form and must be checked through Target before use.
     ''' </summary>
-    Private Shared _openWindows As List(Of WeakReference)
+    Friend Shared _openWindows As List(Of WeakReference)
 
 #Region " Windows Form Designer generated code "
 
@@ -412,5 +412,351 @@ Partial Public Class MainForm
 
 #End Region
 
+#Region " Main window "
+
+    ''' <summary>
+    ''' Getting Started; its Close button only hides it, so the same instance is shown again.
+    ''' </summary>
+    Private _gettingStarted As GraphMenuForm
+
+    Private Shared ReadOnly SliceColours() As Color = {Color.SteelBlue, Color.Orange, Color.SeaGreen, Color.Crimson, Color.Goldenrod, Color.MediumPurple}
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        If _openWindows Is Nothing Then _openWindows = New List(Of WeakReference)
+        _openWindows.Add(New WeakReference(Me))
+        strNoDataEntered = "No graph yet. Make a new graph or open one from the File menu."
+        strNoLineData = "This line graph has no data yet."
+        strNoBarData = "This bar graph has no data yet."
+        strNoPieData = "This pie graph has no data yet."
+    End Sub
+
+    Private Sub InitializeComponent()
+        _menuStrip = New System.Windows.Forms.MenuStrip
+        _fileMenu = New System.Windows.Forms.ToolStripMenuItem("&File")
+        _newMenuItem = New System.Windows.Forms.ToolStripMenuItem("&New...")
+        _openMenuItem = New System.Windows.Forms.ToolStripMenuItem("&Open...")
+        _exitMenuItem = New System.Windows.Forms.ToolStripMenuItem("E&xit")
+        _helpMenu = New System.Windows.Forms.ToolStripMenuItem("&Help")
+        _graphPictureBox = New System.Windows.Forms.PictureBox
+        _openFileDialog = New System.Windows.Forms.OpenFileDialog
+        _statusStrip = New System.Windows.Forms.StatusStrip
+        _notificationStatusLabel = New System.Windows.Forms.ToolStripStatusLabel
+
+        _fileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {_newMenuItem, _openMenuItem, _exitMenuItem})
+        _menuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {_fileMenu, _helpMenu})
+        _statusStrip.Items.Add(_notificationStatusLabel)
+        _graphPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
+        _graphPictureBox.BackColor = Color.White
+        _openFileDialog.Filter = "Graphs (*.line;*.xml)|*.line;*.xml|All files (*.*)|*.*"
+
+        Me.ClientSize = New Size(760, 540)
+        Me.Controls.Add(_graphPictureBox)
+        Me.Controls.Add(_statusStrip)
+        Me.Controls.Add(_menuStrip)
+    End Sub
+
+    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        RedrawGraph()
+        If My.Settings.ShowThisFormAtStartup Then
+            Dim tips As New TipsForm
+            tips.Show(Me)
+        End If
+        ShowGettingStarted()
+    End Sub
+
+    Private Sub ShowGettingStarted()
+        If _gettingStarted Is Nothing OrElse _gettingStarted.IsDisposed Then
+            _gettingStarted = New GraphMenuForm
+            _gettingStarted.Owner = Me
+        End If
+        _gettingStarted.Show()
+        _gettingStarted.Activate()
+    End Sub
+
+    Private Sub _newMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _newMenuItem.Click
+        ShowGettingStarted()
+    End Sub
+
+    Private Sub _exitMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _exitMenuItem.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Makes a new, empty graph. The name Getting Started passes, such as mnuFileBarStackTimes,
+    ''' gives its kind, its bar style and whether it plots dates (Times) or numbers (Numerals); a
+    ''' name it does not know changes nothing.
+    ''' </summary>
+    Public Sub frmMain_CreateNewGraph(ByVal mnuName As String, ByVal e As System.EventArgs)
+        Dim kind As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(mnuName, _
+            "^mnuFile(?:(Line|Bar)(Series|Area|Stack)(Times|Numerals)|(Pie)(Series))$")
+        If Not kind.Success Then Exit Sub
+
+        Select Case kind.Groups(1).Value & kind.Groups(4).Value
+            Case "Line" : gStyleVal = GraphKind.TotalsLine
+            Case "Bar" : gStyleVal = GraphKind.Bar
+            Case "Pie" : gStyleVal = GraphKind.Pie
+        End Select
+        gBarStyleVal = [Enum].Parse(GetType(BarStyle), kind.Groups(2).Value & kind.Groups(5).Value)
+        CurDetails = New gCurDetails
+        CurDetails.dateGraph = kind.Groups(3).Value <> "Numerals"
+        Records = New graphKingRecordType() {}
+        FileName = ""
+        FileTitle = ""
+        _isDrawingEnabled = True
+        RedrawGraph()
+    End Sub
+
+    ''' <summary>
+    ''' Opens a saved graph, whose root is entireFileSaveStruct written with BinaryFormatter, and
+    ''' draws it. A file that is not a saved graph is refused with a message and the graph stays as
+    ''' it was.
+    ''' </summary>
+    Public Sub OpenFile(ByVal path As String)
+        Dim saved As entireFileSaveStruct
+        Try
+            Using stream As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
+                saved = CType(New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(stream), entireFileSaveStruct)
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(Me, "Cannot open " & path & " as a graph." & vbCrLf & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End Try
+
+        globalCurrentEntireSavedRecord = saved
+        Records = saved.gR_save
+        gStyleVal = saved.gStyleVal
+        gBarStyleVal = saved.gBarStyleVal
+        CurDetails = saved.gD_gCurDetails
+        gLegLineMgr = saved.g_saveLeg
+        gLegStackMgr = saved.g_saveStackLeg
+        gLegSeriesMgr = saved.g_saveSeriesLeg
+        gLegAreaMgr = saved.g_saveAreaLeg
+        FileName = path
+        FileTitle = path.Substring(path.LastIndexOfAny(New Char() {"\"c, "/"c}) + 1)
+        CurDetails.curOpenFile = path
+        If RecentFiles Is Nothing OrElse Array.IndexOf(RecentFiles, path) < 0 Then
+            Dim count As Integer = If(RecentFiles Is Nothing, 0, RecentFiles.Length)
+            ReDim Preserve RecentFiles(count)
+            ReDim Preserve RecentFileTitles(count)
+            RecentFiles(count) = path
+            RecentFileTitles(count) = FileTitle
+        End If
+        _isDrawingEnabled = True
+        RedrawGraph()
+    End Sub
+
+    ''' <summary>
+    ''' File > Open...: picks a saved graph with the open file dialog and opens it.
+    ''' </summary>
+    Public Sub mnuFileOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _openMenuItem.Click
+        If _openFileDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+            OpenFile(_openFileDialog.FileName)
+        End If
+    End Sub
+
+#End Region
+
+#Region " Drawing "
+
+    ''' <summary>
+    ''' Shows the current graph again: its title, what the status strip says of it, and the graph
+    ''' itself, which the picture box paints.
+    ''' </summary>
+    Friend Sub RedrawGraph()
+        If _isDrawingEnabled Then
+            Me.Text = "Graphs - " & GraphTitle()
+            _notificationStatusLabel.Text = GraphDescription()
+        Else
+            Me.Text = "Graphs"
+            _notificationStatusLabel.Text = strNoDataEntered
+        End If
+        _graphPictureBox.Invalidate()
+    End Sub
+
+    Friend Function GraphTitle() As String
+        If FileTitle <> "" Then Return FileTitle
+        Return "New " & GraphDescription().ToLower
+    End Function
+
+    ''' <summary>
+    ''' The kind of the graph, with its bar style and whether it plots dates or numbers, which pie
+    ''' graphs do not choose.
+    ''' </summary>
+    Friend Function GraphDescription() As String
+        Select Case gStyleVal
+            Case GraphKind.TotalsLine
+                GraphDescription = "Line graph"
+            Case GraphKind.Bar
+                GraphDescription = "Bar graph"
+            Case Else
+                Return "Pie graph"
+        End Select
+        Return GraphDescription & ", " & gBarStyleVal.ToString & ", " & If(CurDetails.dateGraph, "calendar dates", "numerical values")
+    End Function
+
+    ''' <summary>
+    ''' The text an empty graph shows, after its kind.
+    ''' </summary>
+    Friend Function NoDataText() As String
+        If Not _isDrawingEnabled Then Return strNoDataEntered
+        Select Case gStyleVal
+            Case GraphKind.Bar : Return strNoBarData
+            Case GraphKind.Pie : Return strNoPieData
+            Case Else : Return strNoLineData
+        End Select
+    End Function
+
+    Private Function HasData() As Boolean
+        If Records Is Nothing OrElse Records.Length = 0 Then Return False
+        For Each record As graphKingRecordType In Records
+            If record.gE IsNot Nothing AndAlso record.gE.Length > 0 Then Return True
+            ' A pie shows the first record alone.
+            If gStyleVal = GraphKind.Pie Then Return False
+        Next
+        Return False
+    End Function
+
+    Private Sub _graphPictureBox_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles _graphPictureBox.Paint
+        DrawGraph(e.Graphics, _graphPictureBox.ClientRectangle)
+    End Sub
+
+    Private Sub DrawGraph(ByVal g As Graphics, ByVal area As Rectangle)
+        g.Clear(Color.White)
+        g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+        Dim plot As New Rectangle(area.Left + 50, area.Top + 45, area.Width - 80, area.Height - 80)
+        If _isDrawingEnabled Then
+            Using titleFont As New Font(Me.Font.FontFamily, 14, FontStyle.Bold)
+                g.DrawString(GraphTitle(), titleFont, Brushes.Black, area.Left + 10, area.Top + 8)
+            End Using
+            If gStyleVal <> GraphKind.Pie Then
+                g.DrawLine(Pens.Black, plot.Left, plot.Top, plot.Left, plot.Bottom)
+                g.DrawLine(Pens.Black, plot.Left, plot.Bottom, plot.Right, plot.Bottom)
+            End If
+        End If
+        If Not _isDrawingEnabled OrElse Not HasData() Then
+            Dim centred As New StringFormat
+            centred.Alignment = StringAlignment.Center
+            centred.LineAlignment = StringAlignment.Center
+            g.DrawString(NoDataText(), Me.Font, Brushes.DimGray, plot, centred)
+            Exit Sub
+        End If
+
+        Select Case gStyleVal
+            Case GraphKind.TotalsLine : DrawLines(g, plot)
+            Case GraphKind.Bar : DrawBars(g, plot)
+            Case GraphKind.Pie : DrawPie(g, plot)
+        End Select
+    End Sub
+
+    Private Function XValueOf(ByVal entry As graphKingEntryType) As Double
+        If CurDetails.dateGraph Then Return entry.dateVal.ToOADate
+        Return entry.Xax_Val
+    End Function
+
+    ''' <summary>
+    ''' A line a record through its entries' totals, against their dates or x values, with the
+    ''' graph's shadow under it when the shadow is on.
+    ''' </summary>
+    Private Sub DrawLines(ByVal g As Graphics, ByVal plot As Rectangle)
+        Dim loX As Double = Double.MaxValue, hiX As Double = Double.MinValue, loY As Double = 0, hiY As Double = 0
+        For Each record As graphKingRecordType In Records
+            If record.gE Is Nothing Then Continue For
+            For Each entry As graphKingEntryType In record.gE
+                loX = Math.Min(loX, XValueOf(entry)) : hiX = Math.Max(hiX, XValueOf(entry))
+                loY = Math.Min(loY, entry.total) : hiY = Math.Max(hiY, entry.total)
+            Next
+        Next
+        If hiX = loX Then hiX = loX + 1
+        If hiY = loY Then hiY = loY + 1
+
+        Dim shadow As shadowType = CurDetails.lineShadow
+        For Each record As graphKingRecordType In Records
+            If record.gE Is Nothing OrElse record.gE.Length = 0 Then Continue For
+            Dim points(record.gE.Length - 1) As PointF
+            Dim shadowPoints(record.gE.Length - 1) As PointF
+            For i As Integer = 0 To record.gE.Length - 1
+                points(i) = New PointF(CSng(plot.Left + (XValueOf(record.gE(i)) - loX) / (hiX - loX) * plot.Width), _
+                                       CSng(plot.Bottom - (record.gE(i).total - loY) / (hiY - loY) * plot.Height))
+                shadowPoints(i) = PointF.Add(points(i), shadow.offSet)
+            Next
+            Dim width As Single = Math.Max(1, record.lineWidth)
+            If shadow.showShadow Then
+                ' Blackness runs from -10, nearly clear, to 10, nearly black; focus widens the shadow.
+                Using shadowPen As New Pen(Color.FromArgb(120 + shadow.blackness * 12, Color.Black), width + Math.Max(0, shadow.focus))
+                    DrawPolyline(g, shadowPen, shadowPoints)
+                End Using
+            End If
+            Using linePen As New Pen(record.colourARGB, width)
+                DrawPolyline(g, linePen, points)
+            End Using
+        Next
+    End Sub
+
+    Private Sub DrawPolyline(ByVal g As Graphics, ByVal linePen As Pen, ByVal points() As PointF)
+        If points.Length = 1 Then
+            Using dot As New SolidBrush(linePen.Color)
+                g.FillEllipse(dot, points(0).X - 3, points(0).Y - 3, 6, 6)
+            End Using
+        Else
+            g.DrawLines(linePen, points)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A bar an entry, the height of its incVal, the records' bars side by side.
+    ''' </summary>
+    Private Sub DrawBars(ByVal g As Graphics, ByVal plot As Rectangle)
+        Dim groups As Integer = 0, loY As Double = 0, hiY As Double = 0
+        For Each record As graphKingRecordType In Records
+            If record.gE Is Nothing Then Continue For
+            groups = Math.Max(groups, record.gE.Length)
+            For Each entry As graphKingEntryType In record.gE
+                loY = Math.Min(loY, entry.incVal) : hiY = Math.Max(hiY, entry.incVal)
+            Next
+        Next
+        If hiY = loY Then hiY = loY + 1
+
+        Dim groupWidth As Single = CSng(plot.Width / groups)
+        Dim barWidth As Single = groupWidth * 0.8F / Records.Length
+        Dim zeroY As Single = CSng(plot.Bottom + loY / (hiY - loY) * plot.Height)
+        For r As Integer = 0 To Records.Length - 1
+            If Records(r).gE Is Nothing Then Continue For
+            Using barBrush As New SolidBrush(Records(r).colourARGB)
+                For i As Integer = 0 To Records(r).gE.Length - 1
+                    Dim top As Single = CSng(plot.Bottom - (Records(r).gE(i).incVal - loY) / (hiY - loY) * plot.Height)
+                    g.FillRectangle(barBrush, plot.Left + i * groupWidth + groupWidth * 0.1F + r * barWidth, Math.Min(top, zeroY), barWidth, Math.Abs(zeroY - top))
+                Next
+            End Using
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A slice an entry of the first record, the size of its incVal; entries of no more than
+    ''' zero have no slice.
+    ''' </summary>
+    Private Sub DrawPie(ByVal g As Graphics, ByVal plot As Rectangle)
+        Dim entries() As graphKingEntryType = Records(0).gE
+        Dim total As Double = 0
+        For Each entry As graphKingEntryType In entries
+            If entry.incVal > 0 Then total += entry.incVal
+        Next
+        Dim size As Integer = Math.Min(plot.Width, plot.Height)
+        Dim pieRect As New Rectangle(plot.Left + (plot.Width - size) \ 2, plot.Top + (plot.Height - size) \ 2, size, size)
+        Dim startAngle As Single = -90
+        For i As Integer = 0 To entries.Length - 1
+            If entries(i).incVal <= 0 Then Continue For
+            Dim sweep As Single = CSng(360 * entries(i).incVal / total)
+            Dim sliceColour As Color = entries(i).barColour
+            If sliceColour.IsEmpty Then sliceColour = SliceColours(i Mod SliceColours.Length)
+            Using sliceBrush As New SolidBrush(sliceColour)
+                g.FillPie(sliceBrush, pieRect, startAngle, sweep)
+            End Using
+            startAngle += sweep
+        Next
+    End Sub
+
+#End Region
 
 End Class

@@ -722,6 +722,18 @@ Namespace Global.Graph_King
             ''' </summary>
             <NonSerialized()> _
             Public numItemsInLeg As Short
+
+            ''' <summary>
+            ''' The legend's font style, as fntBold, fntItalics and fntUnderline hold it.
+            ''' </summary>
+            Public ReadOnly Property kbFontStyle() As FontStyle
+                Get
+                    kbFontStyle = FontStyle.Regular
+                    If fntBold Then kbFontStyle = kbFontStyle Or FontStyle.Bold
+                    If fntItalics Then kbFontStyle = kbFontStyle Or FontStyle.Italic
+                    If fntUnderline Then kbFontStyle = kbFontStyle Or FontStyle.Underline
+                End Get
+            End Property
         End Structure
 
         <Serializable()> _
