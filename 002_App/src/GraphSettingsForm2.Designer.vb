@@ -23,6 +23,79 @@ Partial Class GraphSettingsForm2
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
+        Me.ChkIsCricketGraph = New System.Windows.Forms.CheckBox
+        Me.BtnStarColour = New System.Windows.Forms.Button
+        Me.BtnStarCircleColour = New System.Windows.Forms.Button
+        Me.RdoBaseOfBar = New System.Windows.Forms.RadioButton
+        Me.RdoTopOfBar = New System.Windows.Forms.RadioButton
+        Me.BtnHide = New System.Windows.Forms.Button
+        Me.BtnClose = New System.Windows.Forms.Button
+        Me.ColourDialog = New System.Windows.Forms.ColorDialog
+        Me.SuspendLayout()
+        '
+        'ChkIsCricketGraph
+        '
+        Me.ChkIsCricketGraph.Location = New System.Drawing.Point(12, 12)
+        Me.ChkIsCricketGraph.Name = "ChkIsCricketGraph"
+        Me.ChkIsCricketGraph.Size = New System.Drawing.Size(248, 20)
+        Me.ChkIsCricketGraph.Text = "Cricket graph (not out stars)"
+        '
+        'BtnStarColour
+        '
+        Me.BtnStarColour.Location = New System.Drawing.Point(12, 40)
+        Me.BtnStarColour.Name = "BtnStarColour"
+        Me.BtnStarColour.Size = New System.Drawing.Size(120, 23)
+        Me.BtnStarColour.Text = "Star colour..."
+        '
+        'BtnStarCircleColour
+        '
+        Me.BtnStarCircleColour.Location = New System.Drawing.Point(140, 40)
+        Me.BtnStarCircleColour.Name = "BtnStarCircleColour"
+        Me.BtnStarCircleColour.Size = New System.Drawing.Size(120, 23)
+        Me.BtnStarCircleColour.Text = "Star circle colour..."
+        '
+        'RdoBaseOfBar
+        '
+        Me.RdoBaseOfBar.Location = New System.Drawing.Point(12, 72)
+        Me.RdoBaseOfBar.Name = "RdoBaseOfBar"
+        Me.RdoBaseOfBar.Size = New System.Drawing.Size(248, 20)
+        Me.RdoBaseOfBar.Text = "Star at the base of the bar"
+        '
+        'RdoTopOfBar
+        '
+        Me.RdoTopOfBar.Location = New System.Drawing.Point(12, 96)
+        Me.RdoTopOfBar.Name = "RdoTopOfBar"
+        Me.RdoTopOfBar.Size = New System.Drawing.Size(248, 20)
+        Me.RdoTopOfBar.Text = "Star at the top of the bar"
+        '
+        'BtnHide
+        '
+        Me.BtnHide.Location = New System.Drawing.Point(12, 128)
+        Me.BtnHide.Name = "BtnHide"
+        Me.BtnHide.Size = New System.Drawing.Size(120, 23)
+        Me.BtnHide.Text = "Hide"
+        '
+        'BtnClose
+        '
+        Me.BtnClose.Location = New System.Drawing.Point(140, 128)
+        Me.BtnClose.Name = "BtnClose"
+        Me.BtnClose.Size = New System.Drawing.Size(120, 23)
+        Me.BtnClose.Text = "Close"
+        '
+        'GraphSettingsForm2
+        '
+        Me.ClientSize = New System.Drawing.Size(272, 163)
+        Me.Controls.Add(Me.ChkIsCricketGraph)
+        Me.Controls.Add(Me.BtnStarColour)
+        Me.Controls.Add(Me.BtnStarCircleColour)
+        Me.Controls.Add(Me.RdoBaseOfBar)
+        Me.Controls.Add(Me.RdoTopOfBar)
+        Me.Controls.Add(Me.BtnHide)
+        Me.Controls.Add(Me.BtnClose)
+        Me.KeyPreview = True
+        Me.Name = "GraphSettingsForm2"
+        Me.Text = "Graph settings"
+        Me.ResumeLayout(False)
     End Sub
     Friend WithEvents BtnClose As System.Windows.Forms.Button
     Friend WithEvents BtnHide As System.Windows.Forms.Button

@@ -12,19 +12,19 @@ Partial Public Class GraphTypeForm
     Private useDatesValue As Boolean
     Private Sub rdoNumValuesGraph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumberValuesRadio.CheckedChanged
 
-        Me.useDatesValue = Not Me.useDatesValue
+        Me.useDatesValue = Not NumberValuesRadio.Checked
 
     End Sub
 
     Private Sub rdoCalender_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendarRadio.CheckedChanged
 
-        Me.useDatesValue = Not Me.useDatesValue
+        Me.useDatesValue = CalendarRadio.Checked
 
     End Sub
 
     ''' <summary>
-    ''' Setting UseDates changes only the stored flag. The radio buttons are not updated, and the
-    ''' next CheckedChanged inverts whatever was set.
+    ''' Setting UseDates changes only the stored flag. The radio buttons are not updated; the next
+    ''' one checked sets the flag again.
     ''' </summary>
     Public Property UseDates() As Boolean
 

@@ -415,9 +415,11 @@ Partial Public Class MainForm
 #Region " Main window "
 
     ''' <summary>
-    ''' Getting Started; its Close button only hides it, so the same instance is shown again.
+    ''' Getting Started and the graph settings; closing them only hides them, so the same
+    ''' instance is shown again.
     ''' </summary>
     Private _gettingStarted As GraphMenuForm
+    Private _graphSettings As GraphSettingsForm2
 
     Private Shared ReadOnly SliceColours() As Color = {Color.SteelBlue, Color.Orange, Color.SeaGreen, Color.Crimson, Color.Goldenrod, Color.MediumPurple}
 
@@ -438,14 +440,25 @@ Partial Public Class MainForm
         _newMenuItem = New System.Windows.Forms.ToolStripMenuItem("&New...")
         _openMenuItem = New System.Windows.Forms.ToolStripMenuItem("&Open...")
         _exitMenuItem = New System.Windows.Forms.ToolStripMenuItem("E&xit")
+        _toolsMenu = New System.Windows.Forms.ToolStripMenuItem("&Tools")
+        _graphOptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem("Graph &settings...")
+        _showLegendDialogMenuItem = New System.Windows.Forms.ToolStripMenuItem("&Legend options...")
         _helpMenu = New System.Windows.Forms.ToolStripMenuItem("&Help")
+        _aboutMenuItem = New System.Windows.Forms.ToolStripMenuItem("&Tips...")
+        _mainToolStrip = New System.Windows.Forms.ToolStrip
+        _shadowToolButton = New System.Windows.Forms.ToolStripButton("Shadow...")
+        _graphStyleDropDownButton = New System.Windows.Forms.ToolStripDropDownButton("Graph type...")
         _graphPictureBox = New System.Windows.Forms.PictureBox
         _openFileDialog = New System.Windows.Forms.OpenFileDialog
         _statusStrip = New System.Windows.Forms.StatusStrip
         _notificationStatusLabel = New System.Windows.Forms.ToolStripStatusLabel
 
         _fileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {_newMenuItem, _openMenuItem, _exitMenuItem})
-        _menuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {_fileMenu, _helpMenu})
+        _toolsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {_graphOptionsMenuItem, _showLegendDialogMenuItem})
+        _helpMenu.DropDownItems.Add(_aboutMenuItem)
+        _menuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {_fileMenu, _toolsMenu, _helpMenu})
+        _graphStyleDropDownButton.ShowDropDownArrow = False
+        _mainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {_shadowToolButton, _graphStyleDropDownButton})
         _statusStrip.Items.Add(_notificationStatusLabel)
         _graphPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         _graphPictureBox.BackColor = Color.White
@@ -454,30 +467,91 @@ Partial Public Class MainForm
         Me.ClientSize = New Size(760, 540)
         Me.Controls.Add(_graphPictureBox)
         Me.Controls.Add(_statusStrip)
+        Me.Controls.Add(_mainToolStrip)
         Me.Controls.Add(_menuStrip)
     End Sub
 
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         RedrawGraph()
-        If My.Settings.ShowThisFormAtStartup Then
-            Dim tips As New TipsForm
-            tips.Show(Me)
-        End If
-        ShowGettingStarted()
+        If My.Settings.ShowThisFormAtStartup Then ShowTips()
+        ShowKeptWindow(_gettingStarted)
     End Sub
 
-    Private Sub ShowGettingStarted()
-        If _gettingStarted Is Nothing OrElse _gettingStarted.IsDisposed Then
-            _gettingStarted = New GraphMenuForm
-            _gettingStarted.Owner = Me
+    ''' <summary>
+    ''' Shows a window that hides rather than closes, creating it the first time.
+    ''' </summary>
+    Private Sub ShowKeptWindow(Of T As {Form, New})(ByRef window As T)
+        If window Is Nothing OrElse window.IsDisposed Then
+            window = New T
+            window.Owner = Me
         End If
-        _gettingStarted.Show()
-        _gettingStarted.Activate()
+        window.Show()
+        window.Activate()
+    End Sub
+
+    Private Sub ShowTips()
+        Dim tips As New TipsForm
+        tips.Show(Me)
     End Sub
 
     Private Sub _newMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _newMenuItem.Click
-        ShowGettingStarted()
+        ShowKeptWindow(_gettingStarted)
     End Sub
+
+    Private Sub _aboutMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _aboutMenuItem.Click
+        ShowTips()
+    End Sub
+
+    Private Sub _graphOptionsMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _graphOptionsMenuItem.Click
+        ShowKeptWindow(_graphSettings)
+    End Sub
+
+    ''' <summary>
+    ''' The shadow is the line graph's; for a bar or pie graph a note says it is not available.
+    ''' </summary>
+    Private Sub _shadowToolButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _shadowToolButton.Click
+        If gStyleVal <> GraphKind.TotalsLine Then
+            Using notAvailable As New InfoForm
+                notAvailable.ShowDialog(Me)
+            End Using
+            Exit Sub
+        End If
+        Using shadowForm As New ShadowSettingsForm
+            shadowForm.ApplyShadowSettings()
+            shadowForm.ShowDialog(Me)
+        End Using
+        RedrawGraph()
+    End Sub
+
+    ''' <summary>
+    ''' Whether the graph plots dates or numeric values.
+    ''' </summary>
+    Private Sub _graphStyleDropDownButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _graphStyleDropDownButton.Click
+        Using typeForm As New GraphTypeForm
+            typeForm.UseDates = CurDetails.dateGraph
+            typeForm.ShowDialog(Me)
+            CurDetails.dateGraph = typeForm.UseDates
+        End Using
+        RedrawGraph()
+    End Sub
+
+    Private Sub _showLegendDialogMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _showLegendDialogMenuItem.Click
+        Dim legendOptions As New LegendOptionsForm
+        legendOptions.Show(Me)
+        legendOptions.ShowLegendManagers(Me, LegendManagers())
+    End Sub
+
+    ''' <summary>
+    ''' The legend managers of the current graph: the line graph's, or those of the bar style.
+    ''' </summary>
+    Private Function LegendManagers() As graphKingLegendManagerType()
+        If gStyleVal = GraphKind.TotalsLine Then Return gLegLineMgr
+        Select Case gBarStyleVal
+            Case BarStyle.Stack : Return gLegStackMgr
+            Case BarStyle.Area : Return gLegAreaMgr
+            Case Else : Return gLegSeriesMgr
+        End Select
+    End Function
 
     Private Sub _exitMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _exitMenuItem.Click
         Me.Close()

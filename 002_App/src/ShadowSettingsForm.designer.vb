@@ -114,7 +114,7 @@ Partial Class ShadowSettingsForm
         'SecondCaptionLabel
         '
         Me.SecondCaptionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SecondCaptionLabel.Location = New System.Drawing.Point(79, 107)
+        Me.SecondCaptionLabel.Location = New System.Drawing.Point(79, 95)
         Me.SecondCaptionLabel.Name = "SecondCaptionLabel"
         Me.SecondCaptionLabel.Size = New System.Drawing.Size(106, 33)
         Me.SecondCaptionLabel.TabIndex = 7
@@ -124,7 +124,7 @@ Partial Class ShadowSettingsForm
         'FirstCaptionLabel
         '
         Me.FirstCaptionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstCaptionLabel.Location = New System.Drawing.Point(79, 67)
+        Me.FirstCaptionLabel.Location = New System.Drawing.Point(79, 128)
         Me.FirstCaptionLabel.Name = "FirstCaptionLabel"
         Me.FirstCaptionLabel.Size = New System.Drawing.Size(106, 32)
         Me.FirstCaptionLabel.TabIndex = 6
@@ -199,12 +199,12 @@ Partial Class ShadowSettingsForm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(217, 307)
+        Me.Controls.Add(Me.MainMenuStrip)
         Me.Controls.Add(Me.InfoLinkLabel)
         Me.Controls.Add(Me.FourthCaptionLabel)
         Me.Controls.Add(Me.ThirdCaptionLabel)
         Me.Controls.Add(Me.OkButton)
         Me.Controls.Add(Me.ShadowGroupBox)
-        Me.Controls.Add(Me.MainMenuStrip)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         MyBase.MainMenuStrip = Me.MainMenuStrip
         Me.MaximizeBox = False

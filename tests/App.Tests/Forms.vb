@@ -9,16 +9,54 @@ Imports System.Windows.Forms
 Friend Module Forms
 
     ''' <summary>
-    ''' Run as "mono App.Tests.exe Lnk0" in the folder of App.exe: starts the main window, clicks
-    ''' that link of Getting Started, and prints what the main window then shows.
+    ''' Runs the program in a process of its own, from the folder of App.exe and its samples:
+    ''' "mono App.Tests.exe Lnk0" clicks that link of Getting Started and prints what the main
+    ''' window then shows; "mono App.Tests.exe tips True" runs Sub Main, prints whether the tips
+    ''' came up at the start, then sets their "show at startup" choice from the Help menu and ends
+    ''' the program.
     ''' </summary>
     Sub Main(ByVal args() As String)
-        Dim main As MainForm = StartMainWindow()
-        ClickLink(CType(GettingStarted(main).Controls.Find(args(0), True)(0), LinkLabel))
+        If args(0) = "tips" Then
+            ' A user of its own drives the program through its message loop.
+            Dim user As New Threading.Thread(
+                Sub()
+                    Threading.Thread.Sleep(1000)
+                    Dim main As MainForm = grapherui.AllWindows(0)
+                    main.Invoke(New MethodInvoker(
+                        Sub()
+                            Console.Write(main.OwnedForms.OfType(Of TipsForm).Any)
+                            main._aboutMenuItem.PerformClick()
+                            Dim tips As TipsForm = main.OwnedForms.OfType(Of TipsForm).Last
+                            tips.ShowAtStartupCheckBox.Checked = CBool(args(1))
+                            tips.Close()
+                        End Sub))
+                    main.Invoke(New MethodInvoker(AddressOf main._exitMenuItem.PerformClick))
+                End Sub)
+            user.IsBackground = True
+            user.Start()
+            grapherui.Main()
+            Exit Sub
+        End If
+        Dim shown As MainForm = StartMainWindow()
+        ClickLink(CType(GettingStarted(shown).Controls.Find(args(0), True)(0), LinkLabel))
         Dim records() As Graph_King.mMain.graphKingRecordType = Graph_King.mMain.Records
-        Console.Write(String.Join(";", main.FileTitle, Graph_King.mMain.gStyleVal, records.Length, records(0).gE.Length,
-                                  Not GettingStarted(main).Visible AndAlso CountPixels(DrawnGraph(main), records(0).colourARGB) > 50))
+        Console.Write(String.Join(";", shown.FileTitle, Graph_King.mMain.gStyleVal, records.Length, records(0).gE.Length,
+                                  Not GettingStarted(shown).Visible AndAlso CountPixels(DrawnGraph(shown), records(0).colourARGB) > 50))
     End Sub
+
+    Function RunProgram(ByVal ParamArray args() As String) As String
+        Dim run As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "App.Tests.exe") & """ " & String.Join(" ", args))
+        run.UseShellExecute = False
+        run.RedirectStandardOutput = True
+        Using program As Process = Process.Start(run)
+            RunProgram = program.StandardOutput.ReadToEnd
+            Xunit.Assert.True(program.WaitForExit(60000))
+        End Using
+    End Function
+
+    Function Sample(ByVal name As String) As String
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name)
+    End Function
 
     Function GettingStarted(ByVal main As MainForm) As GraphMenuForm
         Return main.OwnedForms.OfType(Of GraphMenuForm).Single
@@ -47,8 +85,8 @@ Friend Module Forms
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
-                If dialog Is Nothing Then Exit Sub
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
+                If dialog Is Nothing OrElse shown.Count > 0 Then Exit Sub
                 timer.Dispose()
                 shown.Add(dialog)
                 answer(dialog)
@@ -62,17 +100,38 @@ Friend Module Forms
     ''' </summary>
     Sub ChooseFile(ByVal dialog As Form, ByVal path As String)
         AllControls(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-        AllControls(dialog).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+        DialogButton(dialog, "Open").PerformClick()
     End Sub
+
+    Function DialogButton(ByVal dialog As Form, ByVal text As String) As Button
+        Return AllControls(dialog).OfType(Of Button).First(Function(b) b.Text = text)
+    End Function
 
     Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
-    Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    ''' <summary>
+    ''' Calls a protected member of a control, as the window system's messages do.
+    ''' </summary>
+    Sub CallProtected(ByVal target As Control, ByVal name As String, ByVal argument As Object)
+        Dim method As Reflection.MethodInfo = Nothing
+        Dim type As Type = target.GetType
+        While method Is Nothing
+            method = type.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
+            type = type.BaseType
+        End While
+        method.Invoke(target, New Object() {argument})
         Pump()
+    End Sub
+
+    Sub ClickLink(ByVal link As LinkLabel)
+        CallProtected(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+    End Sub
+
+    Sub PressKey(ByVal target As Control, ByVal key As Keys)
+        Const WM_KEYDOWN As Integer = &H100
+        CallProtected(target, "WndProc", Message.Create(target.Handle, WM_KEYDOWN, New IntPtr(key), IntPtr.Zero))
     End Sub
 
     ''' <summary>
@@ -86,10 +145,14 @@ Friend Module Forms
     End Function
 
     Function CountPixels(ByVal picture As Drawing.Bitmap, ByVal colour As Drawing.Color) As Integer
+        Return CountPixels(picture, Function(pixel) pixel.ToArgb = colour.ToArgb)
+    End Function
+
+    Function CountPixels(ByVal picture As Drawing.Bitmap, ByVal match As Func(Of Drawing.Color, Boolean)) As Integer
         CountPixels = 0
         For x As Integer = 0 To picture.Width - 1
             For y As Integer = 0 To picture.Height - 1
-                If picture.GetPixel(x, y).ToArgb = colour.ToArgb Then CountPixels += 1
+                If match(picture.GetPixel(x, y)) Then CountPixels += 1
             Next
         Next
     End Function

@@ -9,11 +9,6 @@ Imports Xunit
 Public Class MainWindowTests
     Implements IDisposable
 
-    ''' <summary>
-    ''' The test's own folder, which holds App.exe with the samples beside it.
-    ''' </summary>
-    Private Shared ReadOnly SamplesFolder As String = AppDomain.CurrentDomain.BaseDirectory
-
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
         Global.App.My.MySettings.Default.ShowThisFormAtStartup = True
@@ -65,7 +60,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub NewGraph_WithoutAStyle_ChangesNothing()
         Dim main As MainForm = StartMainWindow()
-        main.OpenFile(IO.Path.Combine(SamplesFolder, "demo.xml"))
+        main.OpenFile(Sample("demo.xml"))
         Dim menu As GraphMenuForm = GettingStarted(main)
         menu.RdoBarGraph.Checked = True
         For Each choice As RadioButton In {menu.RdoSeriesGraph, menu.RdoAreaGraph, menu.RdoStackGraph}
@@ -85,25 +80,18 @@ Public Class MainWindowTests
     Public Sub SampleLink_OpensAndDrawsTheSampleBesideTheProgram(ByVal link As String, ByVal shown As String)
         ' The links look for the samples beside the running program, so the program runs as a
         ' process of its own from the folder that holds App.exe and the samples.
-        Dim run As New ProcessStartInfo("mono", """" & IO.Path.Combine(SamplesFolder, "App.Tests.exe") & """ " & link)
-        run.UseShellExecute = False
-        run.RedirectStandardOutput = True
-        Using program As Process = Process.Start(run)
-            Dim output As String = program.StandardOutput.ReadToEnd
-            Assert.True(program.WaitForExit(60000))
-            Assert.Equal(shown, output)
-        End Using
+        Assert.Equal(shown, RunProgram(link))
     End Sub
 
     <Fact>
     Public Sub Open_ThroughTheFileDialog_FromMenuAndGettingStarted()
         Dim main As MainForm = StartMainWindow()
-        WhenDialogShows(Sub(dialog) ChooseFile(dialog, IO.Path.Combine(SamplesFolder, "traffic.xml")))
+        WhenDialogShows(Sub(dialog) ChooseFile(dialog, Sample("traffic.xml")))
         main._openMenuItem.PerformClick()
         Assert.Equal("traffic.xml", main.FileTitle)
         Assert.True(CurDetails.lineShadow.showShadow)
 
-        WhenDialogShows(Sub(dialog) ChooseFile(dialog, IO.Path.Combine(SamplesFolder, "vietnam.line")))
+        WhenDialogShows(Sub(dialog) ChooseFile(dialog, Sample("vietnam.line")))
         GettingStarted(main).BtnImport.PerformClick()
         Assert.Equal("vietnam.line", main.FileTitle)
         Assert.Equal(GraphKind.Bar, gStyleVal)
@@ -112,7 +100,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub Open_AFileThatIsNotAGraph_IsRefusedAndTheGraphStays()
         Dim main As MainForm = StartMainWindow()
-        main.OpenFile(IO.Path.Combine(SamplesFolder, "demo.xml"))
+        main.OpenFile(Sample("demo.xml"))
         Dim shownRecords() As graphKingRecordType = Records
         Dim notAGraph As String = IO.Path.GetTempFileName
         IO.File.WriteAllText(notAGraph, "<graph>not a saved graph</graph>")
@@ -129,9 +117,9 @@ Public Class MainWindowTests
     <Fact>
     Public Sub GettingStarted_ListsTheFilesOpenedInThisRun()
         Dim main As MainForm = StartMainWindow()
-        main.OpenFile(IO.Path.Combine(SamplesFolder, "demo.xml"))
-        main.OpenFile(IO.Path.Combine(SamplesFolder, "traffic.xml"))
-        main.OpenFile(IO.Path.Combine(SamplesFolder, "demo.xml"))
+        main.OpenFile(Sample("demo.xml"))
+        main.OpenFile(Sample("traffic.xml"))
+        main.OpenFile(Sample("demo.xml"))
 
         Dim menu As New GraphMenuForm
         WhenDialogShows(Sub(dialog) dialog.Close())
@@ -139,6 +127,6 @@ Public Class MainWindowTests
         menu.Show()
         Pump()
         Dim listed() As String = menu.LblRecentFiles.Text.Split({vbCrLf}, StringSplitOptions.None)
-        Assert.Equal({"Recently used Files", IO.Path.Combine(SamplesFolder, "demo.xml"), IO.Path.Combine(SamplesFolder, "traffic.xml")}, listed)
+        Assert.Equal({"Recently used Files", Sample("demo.xml"), Sample("traffic.xml")}, listed)
     End Sub
 End Class
