@@ -32,7 +32,8 @@ Public Class DialogTests
     <Fact>
     Public Sub Shadow_ShowsTheLineGraphsShadow_AndAPresetReachesTheGraph()
         _main.OpenFile(Sample("traffic.xml"))
-        Dim greyBefore As Integer = CountPixels(DrawnGraph(_main), Function(pixel) pixel.R = pixel.G AndAlso pixel.G = pixel.B AndAlso pixel.R < 200)
+        Dim isShadowGrey As Func(Of Color, Boolean) = Function(pixel) pixel.R = pixel.G AndAlso pixel.G = pixel.B AndAlso pixel.R < 200
+        Dim greyBefore As Integer = CountPixels(DrawnGraph(_main), isShadowGrey)
         Dim shown As New List(Of Decimal)
         WhenDialogShows(
             Sub(dialog)
@@ -48,7 +49,7 @@ Public Class DialogTests
         Assert.Equal({4D, 4D, 2D, 3D, 1D}, shown)
         Dim glow As shadowType = CurDetails.lineShadow
         Assert.Equal({True, 0, 0, 8.0F, 2S}, {glow.showShadow, glow.offSet.Width, glow.offSet.Height, glow.focus, glow.blackness})
-        Assert.True(CountPixels(DrawnGraph(_main), Function(pixel) pixel.R = pixel.G AndAlso pixel.G = pixel.B AndAlso pixel.R < 200) > greyBefore)
+        Assert.True(CountPixels(DrawnGraph(_main), isShadowGrey) > greyBefore)
     End Sub
 
     <Fact>
