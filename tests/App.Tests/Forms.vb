@@ -20,8 +20,11 @@ Friend Module Forms
             ' A user of its own drives the program through its message loop.
             Dim user As New Threading.Thread(
                 Sub()
-                    Threading.Thread.Sleep(1000)
-                    Dim main As MainForm = grapherui.AllWindows(0)
+                    Dim main As MainForm = Nothing
+                    Do
+                        Threading.Thread.Sleep(200)
+                        If MainForm._openWindows IsNot Nothing Then main = grapherui.AllWindows(0)
+                    Loop Until main IsNot Nothing AndAlso main.IsHandleCreated
                     main.Invoke(New MethodInvoker(
                         Sub()
                             Console.Write(main.OwnedForms.OfType(Of TipsForm).Any)
@@ -49,8 +52,10 @@ Friend Module Forms
         run.UseShellExecute = False
         run.RedirectStandardOutput = True
         Using program As Process = Process.Start(run)
+            Dim ended As Boolean = program.WaitForExit(60000)
+            If Not ended Then program.Kill()
+            Xunit.Assert.True(ended)
             RunProgram = program.StandardOutput.ReadToEnd
-            Xunit.Assert.True(program.WaitForExit(60000))
         End Using
     End Function
 
