@@ -51,6 +51,10 @@ End Sub
         App.ac.fmCleanUpDangelingComponents()
     End Sub
 
+    Private Sub BtnHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHide.Click
+        Me.Hide()
+    End Sub
+
 #Region "Special Key Events"
     ''' <summary>
     ''' special key events stradling all tab pages

@@ -11,6 +11,10 @@ Public Class TipsForm
 		' back.
 		My.Settings.ShowThisFormAtStartup = Me.ShowAtStartupCheckBox.Checked
 	End Sub
+	Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+		Me.Close()
+	End Sub
+
 	Private Sub TipsForm_Layout(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Layout
 		System.Windows.Forms.Application.DoEvents()
 	End Sub

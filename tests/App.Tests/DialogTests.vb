@@ -25,8 +25,8 @@ Public Class DialogTests
     <Fact>
     Public Sub Tips_ShowAtStartupChoiceIsKeptToTheNextRun()
         RunProgram("tips", "False")
-        Assert.Equal("False", RunProgram("tips", "True"))
-        Assert.Equal("True", RunProgram("tips", "True"))
+        Assert.Equal("False;False", RunProgram("tips", "True"))
+        Assert.Equal("True;False", RunProgram("tips", "True"))
     End Sub
 
     <Fact>
@@ -112,7 +112,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub LegendOptions_OnClose_PruneWindowsThatAreGone()
+    Public Sub LegendOptions_HideHidesIt_AndOnClosePruneWindowsThatAreGone()
         _main.OpenFile(Sample("demo.xml"))
         Dim gone As MainForm = StartMainWindow()
         gone.Dispose()
@@ -120,6 +120,8 @@ Public Class DialogTests
         Dim legend As LegendOptionsForm = _main.OwnedForms.OfType(Of LegendOptionsForm).Single
         Assert.True(legend.Visible)
         Assert.Contains(MainForm._openWindows, Function(window) window.Target Is gone)
+        legend.BtnHide.PerformClick()
+        Assert.False(legend.Visible)
 
         legend.Close()
         Pump()

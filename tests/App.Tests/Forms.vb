@@ -12,8 +12,8 @@ Friend Module Forms
     ''' Runs the program in a process of its own, from the folder of App.exe and its samples:
     ''' "mono App.Tests.exe Lnk0" clicks that link of Getting Started and prints what the main
     ''' window then shows; "mono App.Tests.exe tips True" runs Sub Main, prints whether the tips
-    ''' came up at the start, then sets their "show at startup" choice from the Help menu and ends
-    ''' the program.
+    ''' came up at the start, then sets their "show at startup" choice from the Help menu, closes
+    ''' them with their Close button, prints whether they are still shown and ends the program.
     ''' </summary>
     Sub Main(ByVal args() As String)
         If args(0) = "tips" Then
@@ -31,7 +31,8 @@ Friend Module Forms
                             main._aboutMenuItem.PerformClick()
                             Dim tips As TipsForm = main.OwnedForms.OfType(Of TipsForm).Last
                             tips.ShowAtStartupCheckBox.Checked = CBool(args(1))
-                            tips.Close()
+                            tips.CloseButton.PerformClick()
+                            Console.Write(";" & tips.Visible)
                         End Sub))
                     main.Invoke(New MethodInvoker(AddressOf main._exitMenuItem.PerformClick))
                 End Sub)
