@@ -72,15 +72,17 @@ Public Class GraphSettingsForm2
 #Region "Cricket Graph Methods"
     Public Property ShowCricketGraph() As Boolean
         Get
-            Return Me.cblnChanging
+            Return Me.ChkIsCricketGraph.Checked
         End Get
         Set(ByVal value As Boolean)
-            Me.cblnChanging = value
+            Me.cblnChanging = True
+            Me.ChkIsCricketGraph.Checked = value
+            Me.cblnChanging = False
         End Set
     End Property
 
     Private Sub ChkIsCricketGraph_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkIsCricketGraph.CheckedChanged
-        ' While ShowCricketGraph is set, check changes skip the repaint.
+        ' While ShowCricketGraph sets the box, its check change skips the repaint.
         If Me.cblnChanging Then
             Return
         End If

@@ -39,7 +39,7 @@ Partial Class GraphTypeForm
         '
         'OkButton
         '
-        Me.OkButton.Location = New System.Drawing.Point(100, 230)
+        Me.OkButton.Location = New System.Drawing.Point(100, 284)
         Me.OkButton.Name = "OkButton"
         Me.OkButton.Size = New System.Drawing.Size(123, 23)
         Me.OkButton.TabIndex = 6
@@ -91,7 +91,7 @@ Partial Class GraphTypeForm
         Me.GraphTypeGroupBox.Controls.Add(Me.SeriesRadio)
         Me.GraphTypeGroupBox.Location = New System.Drawing.Point(70, 118)
         Me.GraphTypeGroupBox.Name = "GraphTypeGroupBox"
-        Me.GraphTypeGroupBox.Size = New System.Drawing.Size(186, 106)
+        Me.GraphTypeGroupBox.Size = New System.Drawing.Size(186, 160)
         Me.GraphTypeGroupBox.TabIndex = 8
         Me.GraphTypeGroupBox.TabStop = False
         Me.GraphTypeGroupBox.Text = "Graph mode"
@@ -161,7 +161,7 @@ Partial Class GraphTypeForm
         Me.AcceptButton = Me.OkButton
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(322, 263)
+        Me.ClientSize = New System.Drawing.Size(322, 317)
         Me.Controls.Add(Me.GraphTypeGroupBox)
         Me.Controls.Add(Me.DateOrNumberGroupBox)
         Me.Controls.Add(Me.OkButton)

@@ -13,6 +13,7 @@ Public Class LegendOptionsForm
     Public LegendColour As Color, BorderColour As Color
     Public LegendOrder As Short
     Private stateFlag As Boolean
+    Private legendManagersValue() As Graph_King.mMain.graphKingLegendManagerType
 
 #Region "Events"
     ''' <summary>
@@ -64,7 +65,7 @@ End Sub
         ' ignored, and it becomes True once a bold or bold-italic legend item is seen.
         Static bar As Boolean
         If Not bar Then
-            Dim ar() As Graph_King.mMain.graphKingLegendManagerType
+            Dim ar() As Graph_King.mMain.graphKingLegendManagerType = If(Me.legendManagersValue, New Graph_King.mMain.graphKingLegendManagerType() {})
             Select Case o.KeyCode
 
                 Case System.Windows.Forms.Keys.F1
@@ -127,6 +128,7 @@ End Sub
         Static bar As Boolean
         If bar Then Exit Sub
         bar = True
+        Me.legendManagersValue = o
 
         ' When the Select None button is hidden, selected rows are drawn light gray.
         If BtnSelectNone.Visible = False Then LegendGrid.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.LightGray

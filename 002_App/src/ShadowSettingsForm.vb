@@ -125,6 +125,7 @@ Partial Public Class ShadowSettingsForm
 
         ' Show form.
         form2.ShowDialog()
+        form2.Dispose()
 
 
     End Sub

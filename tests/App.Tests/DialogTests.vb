@@ -112,6 +112,16 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub GraphSettings_ShowCricketGraphSetsAndReadsItsBox()
+        _main._graphOptionsMenuItem.PerformClick()
+        Dim settings As GraphSettingsForm2 = _main.OwnedForms.OfType(Of GraphSettingsForm2).Single
+        settings.ShowCricketGraph = True
+        Assert.True(settings.ChkIsCricketGraph.Checked)
+        settings.ChkIsCricketGraph.Checked = False
+        Assert.False(settings.ShowCricketGraph)
+    End Sub
+
+    <Fact>
     Public Sub LegendOptions_HideHidesIt_AndOnClosePruneWindowsThatAreGone()
         _main.OpenFile(Sample("demo.xml"))
         Dim gone As MainForm = StartMainWindow()
@@ -133,14 +143,18 @@ Public Class DialogTests
     Public Sub GraphType_SetsDatesOrNumbersAsTheCheckedButtonSays()
         _main.OpenFile(Sample("WebGraphCookbook.xml"))
         Dim offered As New List(Of Boolean)
+        Dim allShown As Boolean = False
         WhenDialogShows(
             Sub(dialog)
                 Dim typeForm As GraphTypeForm = CType(dialog, GraphTypeForm)
                 offered.Add(typeForm.UseDates)
+                allShown = typeForm.GraphTypeGroupBox.ClientRectangle.Contains(typeForm.SeriesRadio.Bounds) AndAlso
+                    typeForm.ClientRectangle.Contains(typeForm.OkButton.Bounds)
                 typeForm.NumberValuesRadio.Checked = True
                 typeForm.OkButton.PerformClick()
             End Sub)
         _main._graphStyleDropDownButton.PerformClick()
+        Assert.True(allShown)
         Assert.False(CurDetails.dateGraph)
 
         WhenDialogShows(
