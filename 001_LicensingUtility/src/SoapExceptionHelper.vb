@@ -15,7 +15,7 @@ Public Class SoapExceptionHelper
     Public ReadOnly Property Message() As String
         Get
             Dim myMessage As String = ""
-            If MyException.Detail IsNot Nothing Then
+            If MyException.Detail IsNot Nothing AndAlso MyException.Detail.SelectSingleNode(_msgNodeName) IsNot Nothing Then
                 myMessage = MyException.Detail.SelectSingleNode(_msgNodeName).InnerText
             End If
             Return myMessage
@@ -25,7 +25,7 @@ Public Class SoapExceptionHelper
     Public ReadOnly Property Number() As Int32
         Get
             Dim myNumber As Int32 = 0
-            If MyException.Detail IsNot Nothing Then
+            If MyException.Detail IsNot Nothing AndAlso MyException.Detail.SelectSingleNode(_msgNodeName) IsNot Nothing Then
                 myNumber = CInt(Val(MyException.Detail. _
                   SelectSingleNode(_msgNodeName). _
                   Attributes.GetNamedItem(_numberAttrName).InnerText))

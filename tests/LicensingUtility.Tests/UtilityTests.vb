@@ -124,6 +124,10 @@ Public Class UtilityTests
         Dim plain As New SoapExceptionHelper(New SoapException("no detail", SoapException.ClientFaultCode))
         Assert.Equal("", plain.Message)
         Assert.Equal(0, plain.Number)
+
+        Dim emptyDetail As New SoapExceptionHelper(New SoapException("generic", SoapException.ServerFaultCode, "", New Xml.XmlDocument().CreateElement("detail")))
+        Assert.Equal("", emptyDetail.Message)
+        Assert.Equal(0, emptyDetail.Number)
     End Sub
 
     <Fact>
