@@ -14,6 +14,7 @@ Module modUtils
         key = My.Computer.Registry.LocalMachine.OpenSubKey(sRegPath)
         If Not key Is Nothing Then
             oValue = key.GetValue(sValueName, sDefaultValue)
+            key.Close()
         End If
 
         If oValue Is Nothing Then
@@ -37,7 +38,11 @@ Module modUtils
         If key Is Nothing Then key = My.Computer.Registry.LocalMachine.CreateSubKey(sRegPath)
         ' SetValue rejects Nothing, so a null value is stored as an empty string.
         If String.IsNullOrEmpty(sValue) Then sValue = ""
-        key.SetValue(sValueName, sValue, RegistryValueKind.String)
+        Try
+            key.SetValue(sValueName, sValue, RegistryValueKind.String)
+        Finally
+            key.Close()
+        End Try
     End Sub
 
 End Module
