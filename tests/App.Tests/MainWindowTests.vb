@@ -86,6 +86,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub Open_ThroughTheFileDialog_FromMenuAndGettingStarted()
         Dim main As MainForm = StartMainWindow()
+        ' Mono's dialog would start in the folder it last showed, which a run before may have deleted.
+        main._openFileDialog.InitialDirectory = Sample("")
         WhenDialogShows(Sub(dialog) ChooseFile(dialog, Sample("traffic.xml")))
         main._openMenuItem.PerformClick()
         Assert.Equal("traffic.xml", main.FileTitle)
