@@ -46,21 +46,21 @@ Public Class GraphMenuForm
     Private Sub Lnk0_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lnk0.LinkClicked
         ' Sample files are looked up beside the executable, so they must ship in the startup
         ' folder.
-        grapherui.AllWindows(0).OpenFile(Application.StartupPath & CStr("\vietnam.line"))
+        grapherui.AllWindows(0).OpenFile(Application.StartupPath & "\vietnam.line")
         Me.Hide()
     End Sub
     Private Sub Lnk1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lnk1.LinkClicked
-        grapherui.AllWindows(0).OpenFile(Application.StartupPath & CStr("\demo.xml"))
+        grapherui.AllWindows(0).OpenFile(Application.StartupPath & "\demo.xml")
         Me.Hide()
     End Sub
 
     Private Sub Lnk2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lnk2.LinkClicked
-        grapherui.AllWindows(0).OpenFile(Application.StartupPath & CStr("\WebGraphCookbook.xml"))
+        grapherui.AllWindows(0).OpenFile(Application.StartupPath & "\WebGraphCookbook.xml")
         Me.Hide()
     End Sub
 
     Private Sub Lnk3_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lnk3.LinkClicked
-        grapherui.AllWindows(0).OpenFile(Application.StartupPath & CStr("\traffic.xml"))
+        grapherui.AllWindows(0).OpenFile(Application.StartupPath & "\traffic.xml")
         Me.Hide()
     End Sub
 
