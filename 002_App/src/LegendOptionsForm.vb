@@ -22,7 +22,7 @@ Public Class LegendOptionsForm
     ''' <remarks>
     ''' best to leave here. 
     ''' </remarks>
-    Public Sub HandleLoad(ByVal e As Object, ByVal o As EventArgs) Handles MyBase.Load
+    Public Sub HandleLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         ' Only a form whose Name is "aeTitOFXPane" hides the line/square width box and its label;
         ' the designer names this form "ae".
@@ -42,7 +42,7 @@ End Sub
     ''' An owned form is shown and detached from its owner instead of disposed; the shared cleanup
     ''' runs in both cases.
     ''' </summary>
-    Private Sub LegendOptionsForm_FormClosing(ByVal e As Object, ByVal o As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub LegendOptionsForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         If Not IsNothing(Me.Owner) Then
             Me.Show()
             Me.Owner = Nothing
@@ -60,41 +60,41 @@ End Sub
     ''' <summary>
     ''' special key events stradling all tab pages
     ''' </summary>
-    Private Sub HandleKeyDown(ByVal e As Object, ByVal o As KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
         ' Static, so it keeps its value between key presses. While it is True every key is
         ' ignored, and it becomes True once a bold or bold-italic legend item is seen.
-        Static bar As Boolean
-        If Not bar Then
-            Dim ar() As Graph_King.mMain.graphKingLegendManagerType = If(Me.legendManagersValue, New Graph_King.mMain.graphKingLegendManagerType() {})
-            Select Case o.KeyCode
+        Static ignoreKeys As Boolean
+        If Not ignoreKeys Then
+            Dim managers() As Graph_King.mMain.graphKingLegendManagerType = If(Me.legendManagersValue, New Graph_King.mMain.graphKingLegendManagerType() {})
+            Select Case e.KeyCode
 
                 Case System.Windows.Forms.Keys.F1
 
                     ' F1 is passed on as a Home key-up.
-                    HandleKeyUp(e, New System.Windows.Forms.KeyEventArgs(Keys.Home))
-                    bar = False
+                    HandleKeyUp(sender, New System.Windows.Forms.KeyEventArgs(Keys.Home))
+                    ignoreKeys = False
 
                 Case System.Windows.Forms.Keys.Up
                     If TypeOf Me.ActiveControl Is DataGridView Then
-                        For Each r As Graph_King.mMain.graphKingLegendManagerType In ar
-                            If r.kbFontStyle = FontStyle.Bold OrElse r.kbFontStyle = FontStyle.Bold + FontStyle.Italic Then bar = True : Exit For
+                        For Each r As Graph_King.mMain.graphKingLegendManagerType In managers
+                            If r.kbFontStyle = FontStyle.Bold OrElse r.kbFontStyle = FontStyle.Bold + FontStyle.Italic Then ignoreKeys = True : Exit For
                         Next
-                        If Not bar Then HandleKeyUp(e, o) : bar = False
+                        If Not ignoreKeys Then HandleKeyUp(sender, e) : ignoreKeys = False
                     End If
 
                 Case System.Windows.Forms.Keys.Down
                     If TypeOf Me.ActiveControl Is DataGridView Then
-                        For Each r As Graph_King.mMain.graphKingLegendManagerType In ar
-                            If r.kbFontStyle = FontStyle.Bold OrElse r.kbFontStyle = FontStyle.Bold + FontStyle.Italic Then bar = True : Exit For
+                        For Each r As Graph_King.mMain.graphKingLegendManagerType In managers
+                            If r.kbFontStyle = FontStyle.Bold OrElse r.kbFontStyle = FontStyle.Bold + FontStyle.Italic Then ignoreKeys = True : Exit For
                         Next
-                        If Not bar Then HandleKeyUp(e, o) : bar = False
+                        If Not ignoreKeys Then HandleKeyUp(sender, e) : ignoreKeys = False
                     End If
 
             End Select
         End If
     End Sub
 
-    Private Sub HandleKeyUp(ByVal e As Object, ByVal o As KeyEventArgs)
+    Private Sub HandleKeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
 
     End Sub
 
@@ -105,16 +105,16 @@ End Sub
 #Region "Show Control Data Routines"
     Private Sub ShowControlData()
     End Sub
-    Private Sub OptionControl_Changed(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OptionControl_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
         
     End Sub
-    Private Sub OptionControl_Click(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OptionControl_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub
 
 #End Region
 
-    Private Sub ShowCurrentSettings(ByVal e As Object)
+    Private Sub ShowCurrentSettings(ByVal sender As Object)
 
     End Sub
 
@@ -122,19 +122,19 @@ End Sub
     ''' <summary>
     ''' Selects, Highlights  Some or All legend data grid view checkboxed items 
     ''' </summary>
-    Friend Sub ShowLegendManagers(ByVal e As Object, ByVal o() As Graph_King.mMain.graphKingLegendManagerType)
+    Friend Sub ShowLegendManagers(ByVal sender As Object, ByVal managers() As Graph_King.mMain.graphKingLegendManagerType)
 
         ' Static guard: a call made while one is still running on this form returns at once.
-        Static bar As Boolean
-        If bar Then Exit Sub
-        bar = True
-        Me.legendManagersValue = o
+        Static isShowing As Boolean
+        If isShowing Then Exit Sub
+        isShowing = True
+        Me.legendManagersValue = managers
 
         ' When the Select None button is hidden, selected rows are drawn light gray.
         If BtnSelectNone.Visible = False Then LegendGrid.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.LightGray
-        LegendGrid.ClearSelection() : ShowCurrentSettings(e)
+        LegendGrid.ClearSelection() : ShowCurrentSettings(sender)
 
-        bar = False
+        isShowing = False
 
 
     End Sub
@@ -179,12 +179,12 @@ End Sub
 #End Region
 
 
-    Private Sub TabPage4_Enter(ByVal e As Object, ByVal o As EventArgs) Handles TabPage4.Enter
+    Private Sub TabPage4_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles TabPage4.Enter
 
     End Sub
    
  
-    Private Sub LegendOptionsForm_GotFocus(ByVal e As Object, ByVal o As System.EventArgs) Handles Me.GotFocus
+    Private Sub LegendOptionsForm_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
 
     End Sub
 
