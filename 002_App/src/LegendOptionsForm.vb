@@ -77,7 +77,7 @@ End Sub
                 Case System.Windows.Forms.Keys.Up
                     If TypeOf Me.ActiveControl Is DataGridView Then
                         For Each r As Graph_King.mMain.graphKingLegendManagerType In managers
-                            If r.kbFontStyle = FontStyle.Bold OrElse r.kbFontStyle = FontStyle.Bold + FontStyle.Italic Then ignoreKeys = True : Exit For
+                            If r.fntStyle = FontStyle.Bold OrElse r.fntStyle = FontStyle.Bold + FontStyle.Italic Then ignoreKeys = True : Exit For
                         Next
                         If Not ignoreKeys Then HandleKeyUp(sender, e) : ignoreKeys = False
                     End If
@@ -85,7 +85,7 @@ End Sub
                 Case System.Windows.Forms.Keys.Down
                     If TypeOf Me.ActiveControl Is DataGridView Then
                         For Each r As Graph_King.mMain.graphKingLegendManagerType In managers
-                            If r.kbFontStyle = FontStyle.Bold OrElse r.kbFontStyle = FontStyle.Bold + FontStyle.Italic Then ignoreKeys = True : Exit For
+                            If r.fntStyle = FontStyle.Bold OrElse r.fntStyle = FontStyle.Bold + FontStyle.Italic Then ignoreKeys = True : Exit For
                         Next
                         If Not ignoreKeys Then HandleKeyUp(sender, e) : ignoreKeys = False
                     End If

@@ -726,12 +726,12 @@ Namespace Global.Graph_King
             ''' <summary>
             ''' The legend's font style, as fntBold, fntItalics and fntUnderline hold it.
             ''' </summary>
-            Public ReadOnly Property kbFontStyle() As FontStyle
+            Public ReadOnly Property fntStyle() As FontStyle
                 Get
-                    kbFontStyle = FontStyle.Regular
-                    If fntBold Then kbFontStyle = kbFontStyle Or FontStyle.Bold
-                    If fntItalics Then kbFontStyle = kbFontStyle Or FontStyle.Italic
-                    If fntUnderline Then kbFontStyle = kbFontStyle Or FontStyle.Underline
+                    fntStyle = FontStyle.Regular
+                    If fntBold Then fntStyle = fntStyle Or FontStyle.Bold
+                    If fntItalics Then fntStyle = fntStyle Or FontStyle.Italic
+                    If fntUnderline Then fntStyle = fntStyle Or FontStyle.Underline
                 End Get
             End Property
         End Structure
