@@ -28,11 +28,11 @@ Partial Class ShadowSettingsForm
         Me.ShadowFocusNumeric = New System.Windows.Forms.NumericUpDown()
         Me.BlacknessNumeric = New System.Windows.Forms.NumericUpDown()
         Me.ShadowGroupBox = New System.Windows.Forms.GroupBox()
-        Me.SecondCaptionLabel = New System.Windows.Forms.Label()
-        Me.FirstCaptionLabel = New System.Windows.Forms.Label()
+        Me.FocusCaptionLabel = New System.Windows.Forms.Label()
+        Me.BlacknessCaptionLabel = New System.Windows.Forms.Label()
         Me.OkButton = New System.Windows.Forms.Button()
-        Me.ThirdCaptionLabel = New System.Windows.Forms.Label()
-        Me.FourthCaptionLabel = New System.Windows.Forms.Label()
+        Me.LogoNoteLabel = New System.Windows.Forms.Label()
+        Me.TitleLabel = New System.Windows.Forms.Label()
         Me.MainMenuStrip = New System.Windows.Forms.MenuStrip()
         Me.HelpF1MenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PresetsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -97,8 +97,8 @@ Partial Class ShadowSettingsForm
         '
         'ShadowGroupBox
         '
-        Me.ShadowGroupBox.Controls.Add(Me.SecondCaptionLabel)
-        Me.ShadowGroupBox.Controls.Add(Me.FirstCaptionLabel)
+        Me.ShadowGroupBox.Controls.Add(Me.FocusCaptionLabel)
+        Me.ShadowGroupBox.Controls.Add(Me.BlacknessCaptionLabel)
         Me.ShadowGroupBox.Controls.Add(Me.ShadowCheckBox)
         Me.ShadowGroupBox.Controls.Add(Me.ShadowFocusNumeric)
         Me.ShadowGroupBox.Controls.Add(Me.BlacknessNumeric)
@@ -111,25 +111,25 @@ Partial Class ShadowSettingsForm
         Me.ShadowGroupBox.TabStop = False
         Me.ShadowGroupBox.Text = "Drop shadow preferences"
         '
-        'SecondCaptionLabel
+        'FocusCaptionLabel
         '
-        Me.SecondCaptionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SecondCaptionLabel.Location = New System.Drawing.Point(79, 95)
-        Me.SecondCaptionLabel.Name = "SecondCaptionLabel"
-        Me.SecondCaptionLabel.Size = New System.Drawing.Size(106, 33)
-        Me.SecondCaptionLabel.TabIndex = 7
-        Me.SecondCaptionLabel.Text = "Shadow focus"
-        Me.SecondCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.FocusCaptionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FocusCaptionLabel.Location = New System.Drawing.Point(79, 95)
+        Me.FocusCaptionLabel.Name = "FocusCaptionLabel"
+        Me.FocusCaptionLabel.Size = New System.Drawing.Size(106, 33)
+        Me.FocusCaptionLabel.TabIndex = 7
+        Me.FocusCaptionLabel.Text = "Shadow focus"
+        Me.FocusCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'FirstCaptionLabel
+        'BlacknessCaptionLabel
         '
-        Me.FirstCaptionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstCaptionLabel.Location = New System.Drawing.Point(79, 128)
-        Me.FirstCaptionLabel.Name = "FirstCaptionLabel"
-        Me.FirstCaptionLabel.Size = New System.Drawing.Size(106, 32)
-        Me.FirstCaptionLabel.TabIndex = 6
-        Me.FirstCaptionLabel.Text = "Shadow blackness (-ve for more trans.)"
-        Me.FirstCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BlacknessCaptionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BlacknessCaptionLabel.Location = New System.Drawing.Point(79, 128)
+        Me.BlacknessCaptionLabel.Name = "BlacknessCaptionLabel"
+        Me.BlacknessCaptionLabel.Size = New System.Drawing.Size(106, 32)
+        Me.BlacknessCaptionLabel.TabIndex = 6
+        Me.BlacknessCaptionLabel.Text = "Shadow blackness (-ve for more trans.)"
+        Me.BlacknessCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'OkButton
         '
@@ -140,25 +140,25 @@ Partial Class ShadowSettingsForm
         Me.OkButton.Text = "OK"
         Me.OkButton.UseVisualStyleBackColor = True
         '
-        'ThirdCaptionLabel
+        'LogoNoteLabel
         '
-        Me.ThirdCaptionLabel.ForeColor = System.Drawing.Color.DarkRed
-        Me.ThirdCaptionLabel.Location = New System.Drawing.Point(12, 30)
-        Me.ThirdCaptionLabel.Name = "ThirdCaptionLabel"
-        Me.ThirdCaptionLabel.Size = New System.Drawing.Size(191, 36)
-        Me.ThirdCaptionLabel.TabIndex = 7
-        Me.ThirdCaptionLabel.Text = "The 'Graph_King' logo has the Drop Shadow (or Glow Effects) built in. These prefe" & _
+        Me.LogoNoteLabel.ForeColor = System.Drawing.Color.DarkRed
+        Me.LogoNoteLabel.Location = New System.Drawing.Point(12, 30)
+        Me.LogoNoteLabel.Name = "LogoNoteLabel"
+        Me.LogoNoteLabel.Size = New System.Drawing.Size(191, 36)
+        Me.LogoNoteLabel.TabIndex = 7
+        Me.LogoNoteLabel.Text = "The 'Graph_King' logo has the Drop Shadow (or Glow Effects) built in. These prefe" & _
             "rences will not effect the Logo."
         '
-        'FourthCaptionLabel
+        'TitleLabel
         '
-        Me.FourthCaptionLabel.ForeColor = System.Drawing.Color.DarkRed
-        Me.FourthCaptionLabel.Location = New System.Drawing.Point(12, 6)
-        Me.FourthCaptionLabel.Name = "FourthCaptionLabel"
-        Me.FourthCaptionLabel.Size = New System.Drawing.Size(191, 24)
-        Me.FourthCaptionLabel.TabIndex = 8
-        Me.FourthCaptionLabel.Text = "Drop Shadow Preferences"
-        Me.FourthCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TitleLabel.ForeColor = System.Drawing.Color.DarkRed
+        Me.TitleLabel.Location = New System.Drawing.Point(12, 6)
+        Me.TitleLabel.Name = "TitleLabel"
+        Me.TitleLabel.Size = New System.Drawing.Size(191, 24)
+        Me.TitleLabel.TabIndex = 8
+        Me.TitleLabel.Text = "Drop Shadow Preferences"
+        Me.TitleLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'MainMenuStrip
         '
@@ -201,8 +201,8 @@ Partial Class ShadowSettingsForm
         Me.ClientSize = New System.Drawing.Size(217, 307)
         Me.Controls.Add(Me.MainMenuStrip)
         Me.Controls.Add(Me.InfoLinkLabel)
-        Me.Controls.Add(Me.FourthCaptionLabel)
-        Me.Controls.Add(Me.ThirdCaptionLabel)
+        Me.Controls.Add(Me.TitleLabel)
+        Me.Controls.Add(Me.LogoNoteLabel)
         Me.Controls.Add(Me.OkButton)
         Me.Controls.Add(Me.ShadowGroupBox)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
@@ -231,11 +231,11 @@ Partial Class ShadowSettingsForm
     Friend WithEvents ShadowFocusNumeric As System.Windows.Forms.NumericUpDown
     Friend WithEvents BlacknessNumeric As System.Windows.Forms.NumericUpDown
     Friend WithEvents ShadowGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents SecondCaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents FirstCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents FocusCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents BlacknessCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents OkButton As System.Windows.Forms.Button
-    Friend WithEvents ThirdCaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents FourthCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents LogoNoteLabel As System.Windows.Forms.Label
+    Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents MainMenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents HelpF1MenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PresetsMenuItem As System.Windows.Forms.ToolStripMenuItem
