@@ -70,11 +70,11 @@ Partial Public Class ShadowSettingsForm
 
         ' Needs to have the text converted into a long because it is used as an index for an array.
         Currentuser_As_Desktop().selectedLogo.shadXOff = XOffsetNumeric.Value
-        ' CType from Decimal to Long rounds to a whole number, with halves going to the even side,
-        ' e.g. 2.5 becomes 2.
-        Currentuser_As_Desktop().selectedLogo.shadYOff = CType(YOffsetNumeric.Value, Long)
+        ' A Decimal becomes a whole number with halves going to the even side, e.g. 2.5 becomes 2;
+        ' the Single focus is made whole through Long.
+        Currentuser_As_Desktop().selectedLogo.shadYOff = YOffsetNumeric.Value
         Currentuser_As_Desktop().selectedLogo.shadFocus = CType(ShadowFocusNumeric.Value, Long)
-        Currentuser_As_Desktop().selectedLogo.shadBlackness = CType(BlacknessNumeric.Value, Long)
+        Currentuser_As_Desktop().selectedLogo.shadBlackness = BlacknessNumeric.Value
         Currentuser_As_Desktop().selectedLogo.showShadows = ShadowCheckBox.Checked
 
 
