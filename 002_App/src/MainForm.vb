@@ -46,7 +46,7 @@ Partial Public Class MainForm
     Friend WithEvents _indexMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _searchMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _helpSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _aboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _tipsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _addItemsToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents _toolButtonEight As System.Windows.Forms.ToolStripButton
     Friend WithEvents _toolButtonNine As System.Windows.Forms.ToolStripButton
@@ -444,7 +444,7 @@ Partial Public Class MainForm
         _graphOptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem("Graph &settings...")
         _showLegendDialogMenuItem = New System.Windows.Forms.ToolStripMenuItem("&Legend options...")
         _helpMenu = New System.Windows.Forms.ToolStripMenuItem("&Help")
-        _aboutMenuItem = New System.Windows.Forms.ToolStripMenuItem("&Tips...")
+        _tipsMenuItem = New System.Windows.Forms.ToolStripMenuItem("&Tips...")
         _mainToolStrip = New System.Windows.Forms.ToolStrip
         _shadowToolButton = New System.Windows.Forms.ToolStripButton("Shadow...")
         _graphStyleDropDownButton = New System.Windows.Forms.ToolStripDropDownButton("Graph type...")
@@ -455,7 +455,7 @@ Partial Public Class MainForm
 
         _fileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {_newMenuItem, _openMenuItem, _exitMenuItem})
         _toolsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {_graphOptionsMenuItem, _showLegendDialogMenuItem})
-        _helpMenu.DropDownItems.Add(_aboutMenuItem)
+        _helpMenu.DropDownItems.Add(_tipsMenuItem)
         _menuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {_fileMenu, _toolsMenu, _helpMenu})
         _graphStyleDropDownButton.ShowDropDownArrow = False
         _mainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {_shadowToolButton, _graphStyleDropDownButton})
@@ -498,7 +498,7 @@ Partial Public Class MainForm
         ShowKeptWindow(_gettingStarted)
     End Sub
 
-    Private Sub _aboutMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _aboutMenuItem.Click
+    Private Sub _tipsMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _tipsMenuItem.Click
         ShowTips()
     End Sub
 

@@ -28,7 +28,7 @@ Friend Module Forms
                     main.Invoke(New MethodInvoker(
                         Sub()
                             Console.Write(main.OwnedForms.OfType(Of TipsForm).Any)
-                            main._aboutMenuItem.PerformClick()
+                            main._tipsMenuItem.PerformClick()
                             Dim tips As TipsForm = main.OwnedForms.OfType(Of TipsForm).Last
                             tips.ShowAtStartupCheckBox.Checked = CBool(args(1))
                             tips.CloseButton.PerformClick()
