@@ -3,9 +3,9 @@ Public Class clsBaseSerializable(Of T)
 
     Public Function Serialize(Optional ByVal asEncrypted As Boolean = False) As String
         'serializes this as Xml
-        Dim SoapFormatter As New System.Xml.Serialization.XmlSerializer(GetType(T))
+        Dim serializer As New System.Xml.Serialization.XmlSerializer(GetType(T))
         Dim mStrm As New System.IO.MemoryStream
-        SoapFormatter.Serialize(mStrm, Me)
+        serializer.Serialize(mStrm, Me)
         mStrm.Seek(0, IO.SeekOrigin.Begin)
         Dim mReader As New IO.StreamReader(mStrm)
         Serialize = mReader.ReadToEnd
@@ -18,7 +18,7 @@ Public Class clsBaseSerializable(Of T)
 
     Public Shared Function Deserialize(ByVal strSerialized As String, Optional ByVal asEncrypted As Boolean = False) As T
         'decrypts first if needed, then deserializes.
-        Dim SoapFormatter As System.Xml.Serialization.XmlSerializer
+        Dim serializer As System.Xml.Serialization.XmlSerializer
         Dim mStrm As System.IO.MemoryStream
         Dim mWriter As System.IO.StreamWriter
         Dim sUnencrypted As String
@@ -27,14 +27,14 @@ Public Class clsBaseSerializable(Of T)
             Dim myEncry As New clsEncryption
             sUnencrypted = myEncry.Decrypt(strSerialized)
         End If
-        SoapFormatter = New System.Xml.Serialization.XmlSerializer(GetType(T))
+        serializer = New System.Xml.Serialization.XmlSerializer(GetType(T))
         mStrm = New System.IO.MemoryStream
         mWriter = New System.IO.StreamWriter(mStrm)
         mWriter.WriteLine(sUnencrypted)
         mWriter.Flush()
         mStrm.Seek(0, IO.SeekOrigin.Begin)
         Dim myReturn As T
-        myReturn = SoapFormatter.Deserialize(mStrm)
+        myReturn = serializer.Deserialize(mStrm)
 
         mWriter.Close()
 
@@ -104,12 +104,12 @@ Public Class clsBaseSerializable(Of T)
     End Function
 
     Public Overloads Function ToString() As String
-        Dim fi() As System.Reflection.PropertyInfo = Me.GetType.GetProperties
+        Dim properties() As System.Reflection.PropertyInfo = Me.GetType.GetProperties
         Dim i As Int32
         Dim sReturn As String = ""
 
-        For i = 0 To fi.Length - 1
-            sReturn += ";" & fi(i).Name & "=" & fi(i).GetValue(Me, Nothing)
+        For i = 0 To properties.Length - 1
+            sReturn += ";" & properties(i).Name & "=" & properties(i).GetValue(Me, Nothing)
 
         Next
         If sReturn <> "" Then sReturn = sReturn.Substring(1)
