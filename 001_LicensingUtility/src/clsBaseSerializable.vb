@@ -44,9 +44,7 @@ Public Class clsBaseSerializable(Of T)
     Public Shared Function Compress(ByVal inData As String) As String
         Dim encoding As New System.Text.UTF8Encoding()
         Dim bytes() As Byte = encoding.GetBytes(inData)
-        Dim inMemoryStream As System.IO.MemoryStream = New System.IO.MemoryStream(bytes)
 
-        Dim sCompressInfo As String
         Dim outBytes() As Byte
         Dim outMemoryStream As System.IO.MemoryStream = New System.IO.MemoryStream()
         Dim outData As String
@@ -54,7 +52,6 @@ Public Class clsBaseSerializable(Of T)
             Dim compressedzipStream As System.IO.Compression.GZipStream = New System.IO.Compression.GZipStream(outMemoryStream, System.IO.Compression.CompressionMode.Compress, True)
             compressedzipStream.Write(bytes, 0, bytes.Length)
             compressedzipStream.Close()
-            sCompressInfo = "Original size: " & bytes.Length & ", Compressed size: " & outMemoryStream.Length
             outMemoryStream.Position = 0
             ReDim outBytes(CInt(outMemoryStream.Length - 1))
             outMemoryStream.Read(outBytes, 0, CInt(outMemoryStream.Length))
@@ -80,7 +77,6 @@ Public Class clsBaseSerializable(Of T)
             Dim totalCount As Integer = _ReadStreamToByteArray(compressedzipStream, uncompressedBytes)
             compressedzipStream.Close()
             sDecompress = encoding.GetString(uncompressedBytes, 0, totalCount)
-            Decompress = "Decompressed " & totalCount.ToString & " bytes"
         Catch ex As Exception
             sDecompress = "Error while decompressing data: " & ex.Message
         End Try
@@ -89,7 +85,6 @@ Public Class clsBaseSerializable(Of T)
 
     Private Shared Function _ReadStreamToByteArray(ByVal inStream As IO.Stream, ByRef outArray() As Byte) As Integer
         Dim totalCount As Integer = 0
-        Dim readCounter As Integer = 0
         While True
             If totalCount + 100 > outArray.Length Then ReDim Preserve outArray(outArray.Length * 2 + 100)
             Dim bytesRead As Integer = inStream.Read(outArray, totalCount, 100)
@@ -97,10 +92,9 @@ Public Class clsBaseSerializable(Of T)
                 Exit While
             Else
                 totalCount += bytesRead
-                readCounter += bytesRead
             End If
         End While
-        Return readCounter
+        Return totalCount
     End Function
 
     Public Overloads Function ToString() As String
