@@ -116,16 +116,16 @@ Partial Public Class ShadowSettingsForm
     Private Sub presets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PresetsMenuItem.Click
 
 
-        ' Create form2.
-        Dim form2 As New ShadowPresets(Me)
+        ' Create the presets window.
+        Dim presets As New ShadowPresets(Me)
 
-        ' Center in form1
-        form2.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
-        form2.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        ' Center in this dialog.
+        presets.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        presets.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
 
         ' Show form.
-        form2.ShowDialog()
-        form2.Dispose()
+        presets.ShowDialog()
+        presets.Dispose()
 
 
     End Sub
