@@ -4,7 +4,7 @@ Imports Graph_King.mMain
 Imports Xunit
 
 ''' <summary>
-''' The dialogs as the main window opens them: jobs A6 to A11.
+''' The dialogs as the main window opens them: help, tips, shadow, graph settings, legend options, graph type.
 ''' </summary>
 Public Class DialogTests
     Implements IDisposable

@@ -4,7 +4,7 @@ Imports Graph_King.mMain
 Imports Xunit
 
 ''' <summary>
-''' The main window with Getting Started, as Sub Main starts them: jobs A1 to A5.
+''' The main window with Getting Started, as Sub Main starts them: start, new graph, samples, open, recent files.
 ''' </summary>
 Public Class MainWindowTests
     Implements IDisposable
