@@ -171,7 +171,7 @@ Public Class GraphMenuForm
         System.Windows.Forms.Help.ShowHelp(Me, Process.GetCurrentProcess().ProcessName & ".chm", HelpNavigator.TableOfContents)
     End Sub
 
-    Private Sub GrpBoxLineBarOrPie_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GrpBoxDatesOrNums.Enter
+    Private Sub GrpBoxDatesOrNums_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GrpBoxDatesOrNums.Enter
 
     End Sub
 

@@ -10,13 +10,13 @@ Partial Public Class GraphTypeForm
 
 
     Private useDatesValue As Boolean
-    Private Sub rdoNumValuesGraph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumberValuesRadio.CheckedChanged
+    Private Sub NumberValuesRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumberValuesRadio.CheckedChanged
 
         Me.useDatesValue = Not NumberValuesRadio.Checked
 
     End Sub
 
-    Private Sub rdoCalender_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendarRadio.CheckedChanged
+    Private Sub CalendarRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendarRadio.CheckedChanged
 
         Me.useDatesValue = CalendarRadio.Checked
 
@@ -41,7 +41,7 @@ Partial Public Class GraphTypeForm
 
     End Property
 
-    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
+    Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
 
         ' Close the form.
         Me.Close()

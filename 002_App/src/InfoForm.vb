@@ -3,7 +3,7 @@ Partial Public Class InfoForm
     '
     '   ---- EVENT PROCEURES  ----
 
-    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
 
         ' Close form.
         Me.Close()

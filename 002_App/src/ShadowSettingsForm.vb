@@ -12,7 +12,7 @@ Partial Public Class ShadowSettingsForm
 
     End Sub
 
-    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
+    Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
 
         Me.Close()
 
@@ -113,7 +113,7 @@ Partial Public Class ShadowSettingsForm
 
     End Sub
 
-    Private Sub presets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PresetsMenuItem.Click
+    Private Sub PresetsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PresetsMenuItem.Click
 
 
         ' Create the presets window.
