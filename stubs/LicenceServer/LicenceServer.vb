@@ -65,7 +65,7 @@ Public Module LicenceServer
         faultNode.AppendChild(reply.ImportNode(fault.Detail, True))
 
         Dim bytes() As Byte = Text.Encoding.UTF8.GetBytes(reply.OuterXml)
-        context.Response.StatusCode = 500
+        context.Response.StatusCode = HttpStatusCode.InternalServerError
         context.Response.ContentType = "text/xml; charset=utf-8"
         context.Response.ContentLength64 = bytes.Length
         context.Response.OutputStream.Write(bytes, 0, bytes.Length)
